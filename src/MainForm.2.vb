@@ -1,0 +1,222 @@
+Partial Public Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Resets every brand button to the unselected look; click handlers call this first and then
+    ''' highlight their own button, so the order cannot be swapped.
+    ''' </summary>
+    Private Sub MenuColore()
+        btn_nokia.BackgroundImage = My.Resources.buttonDisable
+        btn_sony.BackgroundImage = My.Resources.buttonDisable
+        btn_sam.BackgroundImage = My.Resources.buttonDisable
+        Btn_LG.BackgroundImage = My.Resources.buttonDisable
+        btn_Mot.BackgroundImage = My.Resources.buttonDisable
+        btn_iphone.BackgroundImage = My.Resources.buttonDisable
+        btn_RIM.BackgroundImage = My.Resources.buttonDisable
+        btn_china.BackgroundImage = My.Resources.buttonDisable
+        btn_user.BackgroundImage = My.Resources.buttonDisable
+        btn_ppc.BackgroundImage = My.Resources.buttonDisable
+
+        btn_nokia.ForeColor = Color.Black
+        btn_sony.ForeColor = Color.Black
+        btn_sam.ForeColor = Color.Black
+        Btn_LG.ForeColor = Color.Black
+        btn_Mot.ForeColor = Color.Black
+        btn_iphone.ForeColor = Color.Black
+        btn_RIM.ForeColor = Color.Black
+        btn_china.ForeColor = Color.Black
+        btn_ppc.ForeColor = Color.Black
+        btn_user.ForeColor = Color.Black
+    End Sub 'Colore
+    ''' <summary>
+    ''' Hides every brand panel so only the one shown afterwards stays visible; a click handler must
+    ''' call this before setting its own panel visible.
+    ''' </summary>
+    Private Sub PanelsVisible()
+        NokiaPanel.Visible = False
+        SonyPanel.Visible = False
+        SamsungPanel.Visible = False
+        LGPanel.Visible = False
+        MotorolaPanel.Visible = False
+        ChinaPanel.Visible = False
+        UserPanel.Visible = False
+        PPCPanel.Visible = False
+
+    End Sub ' Panels Visibility
+    ''' <summary>
+    ''' One Try covers all five brands, so a missing or unreadable folder stops the scan there and
+    ''' the later brands' lists stay empty. Any failure closes down to ClosingForm and hides this
+    ''' form and the welcome screen.
+    ''' </summary>
+    Private Sub getdirectoryinfo()
+        Try
+            Dim filesN As String()
+            Dim l16 As String
+            filesN = IO.Directory.GetDirectories(ModselN)
+            For Each l16 In filesN
+                ' Replace strips the base path to leave the folder name, e.g. base
+                ' "C:\Guides\Nokia\" turns "C:\Guides\Nokia\N95" into "N95". Without a trailing
+                ' separator on the base, each name keeps a leading backslash. Replace removes
+                ' every match, not just the leading one.
+                CBSelModNokia.Items.Add(l16.Replace(ModselN, ""))
+            Next
+            Dim filesS As String()
+            Dim l22 As String
+            filesS = IO.Directory.GetDirectories(ModselSony)
+            For Each l22 In filesS
+                CBSelModSony.Items.Add(l22.Replace(ModselSony, ""))
+            Next
+            Dim filesSa As String()
+            Dim l1 As String
+            filesSa = IO.Directory.GetDirectories(ModselSam)
+            For Each l1 In filesSa
+                CBSelModSam.Items.Add(l1.Replace(ModselSam, ""))
+            Next
+            Dim filesLG As String()
+            Dim l2 As String
+            filesLG = IO.Directory.GetDirectories(ModselLG)
+            For Each l2 In filesLG
+                CBSelModLG.Items.Add(l2.Replace(ModselLG, ""))
+            Next
+            Dim filesMOT As String()
+            Dim l3 As String
+            filesMOT = IO.Directory.GetDirectories(ModselMOT)
+            For Each l3 In filesMOT
+                CBSelModMot.Items.Add(l3.Replace(ModselMOT, ""))
+            Next
+        Catch ex As Exception
+            MsgBox("Please Check All Catagory Folders OR Send Error Report to Me... support@mail.example")
+            ClosingForm.Show()
+            Me.Hide()
+            Greating.Hide()
+        End Try
+    End Sub 'Directory Search
+    ''' <summary>
+    ''' Copies the combo items as strings, so it must run after getdirectoryinfo. It appends, so a
+    ''' second call duplicates every entry.
+    ''' </summary>
+    Private Sub listofstring()
+        Dim List As String
+        For Each List In CBSelModNokia.Items
+            lstFilesNokia.Add(List)
+        Next
+    End Sub 'List
+    Private Sub listofstring1()
+        Dim List As String
+        For Each List In CBSelModSony.Items
+            lstFilesSony.Add(List)
+        Next
+    End Sub 'List
+    Private Sub listofstring2()
+        Dim List As String
+        For Each List In CBSelModSam.Items
+            lstFilesSam.Add(List)
+        Next
+    End Sub 'List
+    Private Sub listofstring3()
+        Dim List As String
+        For Each List In CBSelModLG.Items
+            lstFilesLG.Add(List)
+        Next
+    End Sub 'List
+    Private Sub listofstring4()
+        Dim List As String
+        For Each List In CBSelModMot.Items
+            LstFilesMot.Add(List)
+        Next
+    End Sub 'List
+    ''' <summary>
+    ''' Must run after the lists are filled. A selection lands only where an item with the text
+    ''' "Select All" exists. Any failure is swallowed so loading goes on.
+    ''' </summary>
+    Private Sub getlastitems()
+        Try
+            CBSelModNokia.SelectedItem = "Select All"
+            CBSelModSony.SelectedItem = "Select All"
+            CBSelModSam.SelectedItem = "Select All"
+            CBSelModMot.SelectedItem = "Select All"
+            CBSelModLG.SelectedItem = "Select All"
+        Catch ex As Exception
+        End Try
+    End Sub 'Last Search Combobox Selection
+
+    Public Sub animatedCur()
+        ' A missing cursor file falls back to the default cursor instead of failing.
+        If IO.File.Exists(Anifile) Then
+            Dim cur As IntPtr
+            cur = LoadCursorFromFile(Anifile)
+            Me.Cursor = New Cursor(cur)
+        Else
+            Me.Cursor = Cursors.Default
+        End If
+    End Sub 'Animated cursor
+
+    ''' <summary>
+    ''' Order matters: the welcome screen is shown and painted before the folder scan, the scan
+    ''' fills the combo boxes, the lists copy from them, and only then are selections set.
+    ''' </summary>
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        tadaPlay.Load()
+        tadaPlay.Play()
+        animatedCur()
+        Greating.Show()
+        Me.Refresh()
+        Call getdirectoryinfo()
+        Call listofstring()
+        Call listofstring1()
+        Call listofstring2()
+        Call listofstring3()
+        Call listofstring4()
+        Call getlastitems()
+    End Sub
+
+    ''' <summary>
+    ''' Reset all buttons and panels, then highlight Nokia; the same pattern holds for every brand
+    ''' handler.
+    ''' </summary>
+    Private Sub btn_nokia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_nokia.Click
+        Me.Refresh()
+        notifyplay.Load()
+        notifyplay.Play()
+        MenuColore()
+        btn_nokia.ForeColor = Color.Lime
+        btn_nokia.BackgroundImage = My.Resources.ButtonEnable
+        PanelsVisible()
+        NokiaPanel.Visible = True
+    End Sub
+
+    Private Sub btn_sony_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_sony.Click
+        Me.Refresh()
+        notifyplay.Load()
+        notifyplay.Play()
+        MenuColore()
+        btn_sony.ForeColor = Color.Lime
+        btn_sony.BackgroundImage = My.Resources.ButtonEnable
+
+        PanelsVisible()
+        SonyPanel.Visible = True
+    End Sub
+
+    Private Sub btn_sam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_sam.Click
+        Me.Refresh()
+        notifyplay.Load()
+        notifyplay.Play()
+        MenuColore()
+        btn_sam.ForeColor = Color.Lime
+        btn_sam.BackgroundImage = My.Resources.ButtonEnable
+        PanelsVisible()
+        SamsungPanel.Visible = True
+    End Sub
+
+    Private Sub Btn_LG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_LG.Click
+        Me.Refresh()
+        notifyplay.Load()
+        notifyplay.Play()
+        MenuColore()
+        Btn_LG.ForeColor = Color.Lime
+        Btn_LG.BackgroundImage = My.Resources.ButtonEnable
+        PanelsVisible()
+        LGPanel.Visible = True
+    End Sub
+
+End Class

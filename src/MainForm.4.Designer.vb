@@ -1,0 +1,52 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnsamU As System.Windows.Forms.Button
+    Friend WithEvents btnM As System.Windows.Forms.Button
+    Friend WithEvents btnsamfs As System.Windows.Forms.Button
+    Friend WithEvents btnOISam As System.Windows.Forms.Button
+    Friend WithEvents SamsungPanel As System.Windows.Forms.Panel
+    Friend WithEvents P2Sony As System.Windows.Forms.Panel
+    Friend WithEvents lstbSony As System.Windows.Forms.ListBox
+    Friend WithEvents PBSony As System.Windows.Forms.PictureBox
+    Friend WithEvents btnK As System.Windows.Forms.Button
+    Friend WithEvents btnw As System.Windows.Forms.Button
+    Friend WithEvents btnc As System.Windows.Forms.Button
+    Friend WithEvents btnz As System.Windows.Forms.Button
+    Friend WithEvents btnj As System.Windows.Forms.Button
+    Friend WithEvents btnp As System.Windows.Forms.Button
+    Friend WithEvents btns As System.Windows.Forms.Button
+    Friend WithEvents btnallSony As System.Windows.Forms.Button
+    Friend WithEvents btnFSSony As System.Windows.Forms.Button
+    Friend WithEvents btnOISony As System.Windows.Forms.Button
+    Friend WithEvents btnT As System.Windows.Forms.Button
+    Friend WithEvents P1Sony As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents P3Sony As System.Windows.Forms.Panel
+    Friend WithEvents lbl4 As System.Windows.Forms.Label
+    Friend WithEvents CBSelModSony As System.Windows.Forms.ComboBox
+    Friend WithEvents btnSonySearch As System.Windows.Forms.Button
+    Friend WithEvents lbl0 As System.Windows.Forms.Label
+    Friend WithEvents lbl As System.Windows.Forms.Label
+    Friend WithEvents TBKeywordSony As System.Windows.Forms.TextBox
+    Friend WithEvents CBProblemSony As System.Windows.Forms.ComboBox
+    Friend WithEvents SonyPanel As System.Windows.Forms.Panel
+    Friend WithEvents btn1x As System.Windows.Forms.Button
+    Friend WithEvents btn2x As System.Windows.Forms.Button
+    Friend WithEvents btn3x As System.Windows.Forms.Button
+    Friend WithEvents btn4x As System.Windows.Forms.Button
+    Friend WithEvents btn5x As System.Windows.Forms.Button
+    Friend WithEvents btn6x As System.Windows.Forms.Button
+    Friend WithEvents btn7x As System.Windows.Forms.Button
+    Friend WithEvents btn8x As System.Windows.Forms.Button
+    Friend WithEvents btn9x As System.Windows.Forms.Button
+    Friend WithEvents btnnx As System.Windows.Forms.Button
+    Friend WithEvents btnex As System.Windows.Forms.Button
+    Friend WithEvents btnAllN As System.Windows.Forms.Button
+    Friend WithEvents NokiaP2 As System.Windows.Forms.Panel
+    Friend WithEvents lstbNokia As System.Windows.Forms.ListBox
+    Friend WithEvents NokiaSP As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents NokiaSP2 As System.Windows.Forms.Panel
+    Friend WithEvents lblNokia3 As System.Windows.Forms.Label
+End Class

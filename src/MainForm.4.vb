@@ -1,0 +1,491 @@
+Option Infer On
+
+Imports System.IO
+Imports System.Media
+
+Partial Public Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    '$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$ Samsung Start $$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$
+    Private Sub CBProblemSam_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBProblemSam.SelectedIndexChanged
+        ' This is built before the Try, so a model must already be selected when a problem is
+        ' picked. In the "Select All" case this value is not used.
+        Dim CurrentPath = ModselSam + "\" + CBSelModSam.SelectedItem.ToString + "\"
+        If CBSelModSam.SelectedItem.ToString = "Select All" Then
+            Try
+                Dim FI2 As String() = Nothing
+                ' Every file in every subfolder is searched, not only images. Any failure here,
+                ' such as a missing or unreadable folder, is swallowed and the list keeps its
+                ' previous contents.
+                FI2 = Directory.GetFiles(ModselSam, "*.*", SearchOption.AllDirectories)
+                ' With And rather than AndAlso, both sides are always evaluated. An empty problem
+                ' text leaves the previous list untouched. A search with no matches leaves the
+                ' list cleared and empty.
+                If FI2 IsNot Nothing And CBProblemSam.SelectedItem.ToString <> String.Empty Then
+                    lstbSamsung.Items.Clear()
+                    ' For an empty folder GetUpperBound(0) is -1, so the loop body never runs.
+                    For i = 0 To FI2.GetUpperBound(0)
+                        filePathAndFilename = FI2(i).ToLower
+                        ' The space-free copy lets a keyword typed without spaces still match a
+                        ' spaced name, so "chargingfault" matches "...\Charging Fault.jpg". The
+                        ' keyword keeps its own spaces, so "charging fault" matches only the
+                        ' spaced form.
+                        filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
+                        ' Matching runs on the lowercased full path, so folder names count too. A
+                        ' term equal to a model folder name lists every file under that folder.
+                        If filePathAndFilename.Contains(CBProblemSam.SelectedItem.ToString.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(CBProblemSam.SelectedItem.ToString.ToLower) Then
+                            ' Entries are stored relative to ModselSam, and joining ModselSam with
+                            ' an entry gives the full path back. Example: root "D:\Guides\Samsung"
+                            ' and file "D:\Guides\Samsung\J5\Charging Fault.jpg" list as
+                            ' "\J5\Charging Fault.jpg". Replace is case-sensitive and removes
+                            ' every occurrence of the root, not only the leading one.
+                            lstbSamsung.Items.Add(FI2(i).Replace(ModselSam, ""))
+                        End If
+                    Next i
+                End If
+            Catch ex As Exception
+            End Try
+        Else
+            Try
+                Dim FI2 As String() = Nothing
+                FI2 = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
+                If FI2 IsNot Nothing And CBProblemSam.SelectedItem.ToString <> String.Empty Then
+                    lstbSamsung.Items.Clear()
+                    For i = 0 To FI2.GetUpperBound(0)
+                        filePathAndFilename = FI2(i).ToLower
+                        filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
+                        If filePathAndFilename.Contains(CBProblemSam.SelectedItem.ToString.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(CBProblemSam.SelectedItem.ToString.ToLower) Then
+                            lstbSamsung.Items.Add(FI2(i).Replace(CurrentPath, ""))
+                        End If
+                    Next i
+                End If
+            Catch ex As Exception
+            End Try
+        End If
+    End Sub
+    '$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$ END $$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$
+    '$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$ LG Start $$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$
+    Private Sub CBProblemLG_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBProblemLG.SelectedIndexChanged
+        ' This follows the same rules as the Samsung problem handler. A model must already be
+        ' selected, and entries are relative to the folder that was searched.
+        Dim CurrentPath = ModselLG + "\" + CBSelModLG.SelectedItem.ToString + "\"
+        If CBSelModLG.SelectedItem.ToString = "Select All" Then
+            Try
+                Dim FI2 As String() = Nothing
+                FI2 = Directory.GetFiles(ModselLG, "*.*", SearchOption.AllDirectories)
+                If FI2 IsNot Nothing And CBProblemLG.SelectedItem.ToString <> String.Empty Then
+                    lstbLG.Items.Clear()
+                    For i = 0 To FI2.GetUpperBound(0)
+                        filePathAndFilename = FI2(i).ToLower
+                        filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
+                        If filePathAndFilename.Contains(CBProblemLG.SelectedItem.ToString.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(CBProblemLG.SelectedItem.ToString.ToLower) Then
+                            lstbLG.Items.Add(FI2(i).Replace(ModselLG, ""))
+                        End If
+                    Next i
+                End If
+            Catch ex As Exception
+            End Try
+        Else
+            Try
+                Dim FI2 As String() = Nothing
+                FI2 = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
+                If FI2 IsNot Nothing And CBProblemLG.SelectedItem.ToString <> String.Empty Then
+                    lstbLG.Items.Clear()
+                    For i = 0 To FI2.GetUpperBound(0)
+                        filePathAndFilename = FI2(i).ToLower
+                        filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
+                        If filePathAndFilename.Contains(CBProblemLG.SelectedItem.ToString.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(CBProblemLG.SelectedItem.ToString.ToLower) Then
+                            lstbLG.Items.Add(FI2(i).Replace(CurrentPath, ""))
+                        End If
+                    Next i
+                End If
+            Catch ex As Exception
+            End Try
+        End If
+    End Sub
+    '$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$ END $$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$
+    '$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$ MOTOROLA Start $$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$
+    Private Sub CBProblemMot_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBProblemMot.SelectedIndexChanged
+        ' This follows the same rules as the Samsung problem handler. A model must already be
+        ' selected, and entries are relative to the folder that was searched.
+        Dim CurrentPath = ModselMOT + "\" + CBSelModMot.SelectedItem.ToString + "\"
+        If CBSelModMot.SelectedItem.ToString = "Select All" Then
+            Try
+                Dim FI2 As String() = Nothing
+                FI2 = Directory.GetFiles(ModselMOT, "*.*", SearchOption.AllDirectories)
+                If FI2 IsNot Nothing And CBProblemMot.SelectedItem.ToString <> String.Empty Then
+                    lstbMot.Items.Clear()
+                    For i = 0 To FI2.GetUpperBound(0)
+                        filePathAndFilename = FI2(i).ToLower
+                        filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
+                        If filePathAndFilename.Contains(CBProblemMot.SelectedItem.ToString.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(CBProblemMot.SelectedItem.ToString.ToLower) Then
+                            lstbMot.Items.Add(FI2(i).Replace(ModselMOT, ""))
+                        End If
+                    Next i
+                End If
+            Catch ex As Exception
+            End Try
+        Else
+            Try
+                Dim FI2 As String() = Nothing
+                FI2 = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
+                If FI2 IsNot Nothing And CBProblemMot.SelectedItem.ToString <> String.Empty Then
+                    lstbMot.Items.Clear()
+                    For i = 0 To FI2.GetUpperBound(0)
+                        filePathAndFilename = FI2(i).ToLower
+                        filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
+                        If filePathAndFilename.Contains(CBProblemMot.SelectedItem.ToString.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(CBProblemMot.SelectedItem.ToString.ToLower) Then
+                            lstbMot.Items.Add(FI2(i).Replace(CurrentPath, ""))
+                        End If
+                    Next i
+                End If
+            Catch ex As Exception
+            End Try
+        End If
+    End Sub
+    '$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$ END $$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$
+    Private Sub btnNokiaSearch_Click(sender As Object, e As EventArgs) Handles btnNokiaSearch.Click
+        ' The sound plays before any check, so it plays even when the search ends in the model
+        ' warning.
+        tadaPlay.Play()
+
+
+        Try
+            ' If no model is selected, ToString throws here and the outer Catch shows the "Check
+            ' Model" message. Both branches below swallow their own directory errors, so for Nokia
+            ' that message appears only when no model is selected.
+            If CBSelModNokia.SelectedItem.ToString = "Select All" Then
+
+                ' onlyfilerun is the prefix that the open and preview handlers join with a list
+                ' entry when a specific model is selected.
+                onlyfilerun = ModselN + Me.CBSelModNokia.SelectedItem.ToString + "\"
+                Dim FI2 As String() = Nothing
+                Dim CurrentPath = ModselN
+                Try
+                FI2 = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
+                ' With an empty keyword the list is not cleared and the previous results stay.
+                If FI2 IsNot Nothing And TBKeywordNokia.Text <> String.Empty Then
+                    lstbNokia.Items.Clear()
+                        For i = 0 To FI2.GetUpperBound(0)
+                            filePathAndFilename = FI2(i).ToLower
+                            filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
+                        If filePathAndFilename.Contains(TBKeywordNokia.Text.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(TBKeywordNokia.Text.ToLower) Then
+                            lstbNokia.Items.Add(FI2(i).Replace(CurrentPath, ""))
+                        End If
+                    Next i
+                End If
+                Catch ex As Exception
+                End Try
+            Else
+                Dim FI2 As String() = Nothing
+                ' Entries have this whole prefix removed, so each listed name is relative to the
+                ' model folder.
+                Dim CurrentPath = ModselN + "\" + Me.CBSelModNokia.SelectedItem.ToString + "\"
+                onlyfilerun = ModselN + Me.CBSelModNokia.SelectedItem.ToString + "\"
+                Try
+                FI2 = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
+                If FI2 IsNot Nothing And TBKeywordNokia.Text <> String.Empty Then
+                    lstbNokia.Items.Clear()
+                        For i = 0 To FI2.GetUpperBound(0)
+                            filePathAndFilename = FI2(i).ToLower
+                            filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
+                        If filePathAndFilename.Contains(TBKeywordNokia.Text.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(TBKeywordNokia.Text.ToLower) Then
+                            lstbNokia.Items.Add(FI2(i).Replace(CurrentPath, ""))
+                        End If
+                    Next i
+                End If
+                Catch ex As Exception
+
+                End Try
+                    End If
+        Catch ex As Exception
+            MsgBox("Please! Check Model First From 'Set Model' Dropdown option.")
+            Exit Sub
+        End Try
+    End Sub
+    'SONY
+    Private Sub btnSonySearch_Click(sender As Object, e As EventArgs) Handles btnSonySearch.Click
+        tadaPlay.Play()
+
+        Try
+            ' In the "Select All" branch, directory errors are swallowed and the list keeps its
+            ' previous contents.
+            If CBSelModSony.SelectedItem.ToString = "Select All" Then
+                Try
+                    Dim CurrentPath = ModselSony
+                    Dim FI2 As String() = Nothing
+                    FI2 = Directory.GetFiles(ModselSony, "*.*", SearchOption.AllDirectories)
+                    If FI2 IsNot Nothing And TBKeywordSony.Text <> String.Empty Then
+                        lstbSony.Items.Clear()
+                        For i = 0 To FI2.GetUpperBound(0)
+
+                            filePathAndFilename = FI2(i).ToLower
+                            filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
+                            If filePathAndFilename.Contains(TBKeywordSony.Text.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(TBKeywordSony.Text.ToLower) Then
+                                lstbSony.Items.Add(FI2(i).Replace(ModselSony, ""))
+                            End If
+                        Next i
+                    End If
+                Catch ex As Exception
+
+                End Try
+            Else
+                ' This branch has no inner Try. A missing or unreadable model folder goes to the
+                ' outer Catch and shows the "Check Model" message.
+                Dim FI2 As String() = Nothing
+                ' The model name is appended directly to ModselSony, with only a trailing
+                ' backslash added. Listed entries have this whole prefix removed.
+                Dim CurrentPath = ModselSony + Me.CBSelModSony.SelectedItem.ToString + "\"
+                FI2 = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
+                If FI2 IsNot Nothing And TBKeywordSony.Text <> String.Empty Then
+                    lstbSony.Items.Clear()
+                    For i = 0 To FI2.GetUpperBound(0)
+
+                        filePathAndFilename = FI2(i).ToLower
+                        filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
+                        If filePathAndFilename.Contains(TBKeywordSony.Text.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(TBKeywordSony.Text.ToLower) Then
+                            lstbSony.Items.Add(FI2(i).Replace(CurrentPath, ""))
+                        End If
+                    Next i
+                End If
+            End If
+        Catch ex As Exception
+            MsgBox("Please! Check Model First From 'Set Model' Dropdown option.")
+            Exit Sub
+        End Try
+    End Sub
+    'samsung
+    Private Sub btnsamsearch_Click(sender As Object, e As EventArgs) Handles btnsamsearch.Click
+        tadaPlay.Play()
+        Try
+            ' In the "Select All" branch, directory errors are swallowed and the list keeps its
+            ' previous contents.
+            If CBSelModSam.SelectedItem.ToString = "Select All" Then
+                Try
+                    Dim CurrentPath = ModselSam
+                    Dim FI2 As String() = Nothing
+                    FI2 = Directory.GetFiles(ModselSam, "*.*", SearchOption.AllDirectories)
+                    If FI2 IsNot Nothing And TBKeywordSam.Text <> String.Empty Then
+                        Me.lstbSamsung.Items.Clear()
+                        For i = 0 To FI2.GetUpperBound(0)
+                            filePathAndFilename = FI2(i).ToLower
+                            filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
+                            If filePathAndFilename.Contains(TBKeywordSam.Text.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(TBKeywordSam.Text.ToLower) Then
+                                lstbSamsung.Items.Add(FI2(i).Replace(ModselSam, ""))
+                            End If
+                        Next i
+                    End If
+                Catch ex As Exception
+
+                End Try
+            Else
+                Dim FI2 As String() = Nothing
+                ' The model name is appended directly to ModselSam, with only a trailing backslash
+                ' added. A failure here shows the "Check Model" message.
+                Dim CurrentPath = ModselSam + Me.CBSelModSam.SelectedItem.ToString + "\"
+                FI2 = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
+                If FI2 IsNot Nothing And TBKeywordSam.Text <> String.Empty Then
+                    Me.lstbSamsung.Items.Clear()
+                    For i = 0 To FI2.GetUpperBound(0)
+                        filePathAndFilename = FI2(i).ToLower
+                        filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
+                        If filePathAndFilename.Contains(TBKeywordSam.Text.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(TBKeywordSam.Text.ToLower) Then
+                            lstbSamsung.Items.Add(FI2(i).Replace(CurrentPath, ""))
+                        End If
+                    Next i
+                End If
+            End If
+        Catch ex As Exception
+            MsgBox("Please! Check Model First From 'Set Model' Dropdown option.")
+            Exit Sub
+        End Try
+    End Sub
+    'LG
+    Private Sub btnLGSearch_Click(sender As Object, e As EventArgs) Handles btnLGSearch.Click
+        tadaPlay.Play()
+        Try
+            ' In the "Select All" branch, directory errors are swallowed and the list keeps its
+            ' previous contents.
+            If CBSelModLG.SelectedItem.ToString = "Select All" Then
+                Try
+                    Dim CurrentPath = ModselLG
+                    Dim FI2 As String() = Nothing
+                    FI2 = Directory.GetFiles(ModselLG, "*.*", SearchOption.AllDirectories)
+                    If FI2 IsNot Nothing And TBKeywordLG.Text <> String.Empty Then
+                        Me.lstbLG.Items.Clear()
+                        For i = 0 To FI2.GetUpperBound(0)
+                            filePathAndFilename = FI2(i).ToLower
+                            filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
+                            If filePathAndFilename.Contains(TBKeywordLG.Text.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(TBKeywordLG.Text.ToLower) Then
+                                lstbLG.Items.Add(FI2(i).Replace(ModselLG, ""))
+                            End If
+                        Next i
+                    End If
+                Catch ex As Exception
+                 End Try
+            Else
+                Dim FI2 As String() = Nothing
+                ' The model name is appended directly to ModselLG, with only a trailing backslash
+                ' added. A failure here shows the "Check Model" message.
+                Dim CurrentPath = ModselLG + Me.CBSelModLG.SelectedItem.ToString + "\"
+                FI2 = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
+                If FI2 IsNot Nothing And TBKeywordLG.Text <> String.Empty Then
+                    Me.lstbLG.Items.Clear()
+                    For i = 0 To FI2.GetUpperBound(0)
+                        filePathAndFilename = FI2(i).ToLower
+                        filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
+                        If filePathAndFilename.Contains(TBKeywordLG.Text.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(TBKeywordLG.Text.ToLower) Then
+                            lstbLG.Items.Add(FI2(i).Replace(CurrentPath, ""))
+                        End If
+                    Next i
+                End If
+            End If
+        Catch ex As Exception
+            MsgBox("Please! Check Model First From 'Set Model' Dropdown option.")
+            Exit Sub
+        End Try
+
+    End Sub
+    'Motorola
+    Private Sub btnMotSearch_Click(sender As Object, e As EventArgs) Handles btnMotSearch.Click
+        tadaPlay.Play()
+        Try
+            ' In the "Select All" branch, directory errors are swallowed and the list keeps its
+            ' previous contents.
+            If CBSelModMot.SelectedItem.ToString = "Select All" Then
+                Try
+                    Dim CurrentPath = ModselMOT
+                    Dim FI2 As String() = Nothing
+                    FI2 = Directory.GetFiles(ModselMOT, "*.*", SearchOption.AllDirectories)
+                    If FI2 IsNot Nothing And TBKeywordMot.Text <> String.Empty Then
+                        Me.lstbMot.Items.Clear()
+                        For i = 0 To FI2.GetUpperBound(0)
+                            filePathAndFilename = FI2(i).ToLower
+                            filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
+                            If filePathAndFilename.Contains(TBKeywordMot.Text.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(TBKeywordMot.Text.ToLower) Then
+                                lstbMot.Items.Add(FI2(i).Replace(ModselMOT, ""))
+                            End If
+                        Next i
+                    End If
+                Catch ex As Exception
+
+                End Try
+            Else
+                Dim FI2 As String() = Nothing
+                ' The model name is appended directly to ModselMOT, with only a trailing backslash
+                ' added. A failure here shows the "Check Model" message.
+                Dim CurrentPath = ModselMOT + Me.CBSelModMot.SelectedItem.ToString + "\"
+                FI2 = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
+                If FI2 IsNot Nothing And TBKeywordMot.Text <> String.Empty Then
+                    Me.lstbMot.Items.Clear()
+                    For i = 0 To FI2.GetUpperBound(0)
+                        filePathAndFilename = FI2(i).ToLower
+                        filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
+                        If filePathAndFilename.Contains(TBKeywordMot.Text.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(TBKeywordMot.Text.ToLower) Then
+                            lstbMot.Items.Add(FI2(i).Replace(CurrentPath, ""))
+                        End If
+                    Next i
+                End If
+            End If
+        Catch ex As Exception
+            MsgBox("Please! Check Your Model First From 'Set Model' Dropdown option.")
+            Exit Sub
+        End Try
+    End Sub
+    Private Sub lstbNokia_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles lstbNokia.MouseDoubleClick
+        Try
+
+            If CBSelModNokia.SelectedItem.ToString = "Select All" Then
+                ' "Select All" entries are relative to ModselN, so ModselN is joined back on.
+                ' Process.Start on a file path opens the file with its associated program.
+                System.Diagnostics.Process.Start(ModselN + lstbNokia.SelectedItem.ToString())
+                lblFS.Text = ModselN + lstbNokia.SelectedItem.ToString()
+            Else
+                ' This uses onlyfilerun as last set by a mouse-down, a selection change or a
+                ' search. This handler does not set it itself.
+                System.Diagnostics.Process.Start(onlyfilerun + lstbNokia.SelectedItem.ToString())
+                lblFS.Text = onlyfilerun + lstbNokia.SelectedItem.ToString()
+            End If
+
+        Catch ex As Exception
+
+        End Try
+        ' This is outside the Try, so the picture repaints even when opening the file fails.
+        PBNokia.Refresh()
+    End Sub
+
+
+    Private Sub lstbNokia_MouseDown(sender As Object, e As MouseEventArgs) Handles lstbNokia.MouseDown
+        Try
+            ' This is recomputed from the current model on every click. A later open therefore
+            ' uses the model selected now, not the one that was selected when the list was filled.
+            onlyfilerun = ModselN + CBSelModNokia.SelectedItem.ToString + "\"
+            If CBSelModNokia.SelectedItem.ToString = "Select All" Then
+                ' lblFS.Text is set after ImageLocation. If SelectedItem is Nothing, this line
+                ' throws first and the label keeps the previous path.
+                Me.PBNokia.ImageLocation = ModselN + lstbNokia.SelectedItem.ToString()
+                lblFS.Text = ModselN + lstbNokia.SelectedItem.ToString()
+            Else
+
+                Me.PBNokia.ImageLocation = onlyfilerun + lstbNokia.SelectedItem.ToString()
+                lblFS.Text = onlyfilerun + lstbNokia.SelectedItem.ToString()
+            End If
+        Catch ex As Exception
+
+        End Try
+        PBNokia.Refresh()
+    End Sub
+    ''' <summary>
+    ''' The path rules are the same as in the mouse-down handler. The sound plays before the
+    ''' selection is checked.
+    ''' </summary>
+    Private Sub lstbNokia_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lstbNokia.SelectedIndexChanged
+        startplay.Play()
+        Try
+            onlyfilerun = ModselN + CBSelModNokia.SelectedItem.ToString + "\"
+            If CBSelModNokia.SelectedItem.ToString = "Select All" Then
+                Me.PBNokia.ImageLocation = ModselN + lstbNokia.SelectedItem.ToString()
+                lblFS.Text = ModselN + lstbNokia.SelectedItem.ToString()
+            Else
+
+                Me.PBNokia.ImageLocation = onlyfilerun + lstbNokia.SelectedItem.ToString()
+                lblFS.Text = onlyfilerun + lstbNokia.SelectedItem.ToString()
+            End If
+        Catch ex As Exception
+
+        End Try
+        PBNokia.Refresh()
+    End Sub
+    ''' <summary>
+    ''' This opens the file using onlyfilerun as set by the last click or selection change. It does
+    ''' not change the preview or the label.
+    ''' </summary>
+    Private Sub btnOINokia_Click(sender As Object, e As EventArgs) Handles btnOINokia.Click
+        startplay.Play()
+        Try
+            If CBSelModNokia.SelectedItem.ToString = "Select All" Then
+                System.Diagnostics.Process.Start(ModselN + lstbNokia.SelectedItem.ToString())
+            Else
+
+                System.Diagnostics.Process.Start(onlyfilerun + lstbNokia.SelectedItem.ToString())
+
+            End If
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+
+    Private Sub btnFSNokia_Click(sender As Object, e As EventArgs) Handles btnFSNokia.Click
+        dingplay.Play()
+
+        ' A blank label means nothing has been previewed or opened yet, so the full-screen form is
+        ' not shown.
+        If Me.lblFS.Text = "" Then
+            Exit Sub
+        End If
+
+        FullScreen.Show()
+    End Sub
+End Class
