@@ -32,7 +32,7 @@ Partial Class ClosingForm
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
-        Me.BackgroundImage = Global.Mobile_Repairing_Guide.My.Resources.Resources.thanksshariqdon
+        Me.BackgroundImage = Global.Mobile_Repairing_Guide.My.Resources.Resources.thankszenvivex
         Me.ClientSize = New System.Drawing.Size(487, 191)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "ClosingForm"

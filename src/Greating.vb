@@ -28,7 +28,8 @@ Public Class Greating
     Private Sub tmrGreating_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrGreating.Tick
         Try
             ' Each tick shrinks the panel by six pixels. From index 565 it reaches index 1 after
-            ' 94 ticks; the next step goes below zero and throws, and the catch ends the screen.
+            ' 94 ticks; the next step would go below -1, so it throws, and the catch ends the screen.
+            If DUDGreating.SelectedIndex - 6 < -1 Then Throw New ArgumentOutOfRangeException("SelectedIndex")
             DUDGreating.SelectedIndex -= 6
             Me.Refresh()
         Catch ex As Exception

@@ -56,7 +56,7 @@ Partial Public Class MainForm
             For Each l16 In filesN
                 ' Replace strips the base path to leave the folder name, e.g. base
                 ' "C:\Guides\Nokia\" turns "C:\Guides\Nokia\N95" into "N95". Without a trailing
-                ' separator on the base, each name keeps a leading backslash. Replace removes
+                ' separator on the base, each name keeps a leading separator. Replace removes
                 ' every match, not just the leading one.
                 CBSelModNokia.Items.Add(l16.Replace(ModselN, ""))
             Next

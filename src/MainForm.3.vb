@@ -160,7 +160,7 @@ Partial Public Class MainForm
             ' This local hides the field of the same name, so the field is not changed in this
             ' handler. With ModselN "D:\Guide\" and model "N95" it is "D:\Guide\N95\", and listed
             ' entries lose that whole prefix, for example "Mic.pdf".
-            Dim onlyfilerun As String = ModselN & CBSelModNokia.SelectedItem.ToString + "\"
+            Dim onlyfilerun As String = ModselN & CBSelModNokia.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             lstbNokia.Items.Clear()
             For Each foundFile As String In My.Computer.FileSystem.GetFiles _
          (onlyfilerun, FileIO.SearchOption.SearchAllSubDirectories)
@@ -176,9 +176,9 @@ Partial Public Class MainForm
     End Sub
     Private Sub CBProblemNokia_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBProblemNokia.SelectedIndexChanged
         ' Built before the "Select All" test but used only in the Else branch, both as the folder
-        ' to search and as the prefix cut from each result. Unlike onlyfilerun, it puts "\"
+        ' to search and as the prefix cut from each result. Unlike onlyfilerun, it puts a separator
         ' between ModselN and the model name.
-        Dim sourceDirectory As String = ModselN + "\" + CBSelModNokia.SelectedItem.ToString() + "\"
+        Dim sourceDirectory As String = ModselN + IO.Path.DirectorySeparatorChar + CBSelModNokia.SelectedItem.ToString() + IO.Path.DirectorySeparatorChar
         Dim txtFiles() As String
         If CBSelModNokia.SelectedItem.ToString = "Select All" Then
             ' Any exception in this branch, such as a missing or unreadable root folder, is
@@ -336,7 +336,7 @@ Partial Public Class MainForm
                 lstbSony.Items.Add(newfile.Replace(ModselSony, ""))
             Next
         Else
-            Dim onlyfilerun As String = ModselSony & CBSelModSony.SelectedItem.ToString + "\"
+            Dim onlyfilerun As String = ModselSony & CBSelModSony.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             lstbSony.Items.Clear()
             For Each foundFile As String In My.Computer.FileSystem.GetFiles _
          (onlyfilerun, FileIO.SearchOption.SearchAllSubDirectories)
@@ -347,12 +347,12 @@ Partial Public Class MainForm
 
         ' This assigns the field, not the local from the Else branch, which is out of scope here.
         ' For "Select All" the field becomes the root followed by "Select All\".
-        onlyfilerun = ModselSony & CBSelModSony.SelectedItem.ToString + "\"
+        onlyfilerun = ModselSony & CBSelModSony.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
         Refresh()
         CBProblemSony.Enabled = True
     End Sub
     Private Sub CBProblemSony_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBProblemSony.SelectedIndexChanged
-        Dim sourceDirectory As String = ModselSony + "\" + CBSelModSony.SelectedItem.ToString() + "\"
+        Dim sourceDirectory As String = ModselSony + IO.Path.DirectorySeparatorChar + CBSelModSony.SelectedItem.ToString() + IO.Path.DirectorySeparatorChar
         Dim txtFiles() As String
 
         Dim fileNames() As String
@@ -488,7 +488,7 @@ Partial Public Class MainForm
                 lstbSamsung.Items.Add(newfile.Replace(ModselSam, ""))
             Next
         Else
-            Dim onlyfilerun As String = ModselSam & CBSelModSam.SelectedItem.ToString + "\"
+            Dim onlyfilerun As String = ModselSam & CBSelModSam.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             lstbSamsung.Items.Clear()
             For Each foundFile As String In My.Computer.FileSystem.GetFiles _
          (onlyfilerun, FileIO.SearchOption.SearchAllSubDirectories)
@@ -497,7 +497,7 @@ Partial Public Class MainForm
             Next
         End If
 
-        onlyfilerun = ModselSam & CBSelModSam.SelectedItem.ToString + "\"
+        onlyfilerun = ModselSam & CBSelModSam.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
         Refresh()
     End Sub
 
@@ -591,7 +591,7 @@ Partial Public Class MainForm
                 lstbLG.Items.Add(newfile.Replace(ModselLG, ""))
             Next
         Else
-            Dim onlyfilerun As String = ModselLG & CBSelModLG.SelectedItem.ToString + "\"
+            Dim onlyfilerun As String = ModselLG & CBSelModLG.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             lstbLG.Items.Clear()
             For Each foundFile As String In My.Computer.FileSystem.GetFiles _
          (onlyfilerun, FileIO.SearchOption.SearchAllSubDirectories)
@@ -600,7 +600,7 @@ Partial Public Class MainForm
             Next
         End If
 
-        onlyfilerun = ModselLG & CBSelModLG.SelectedItem.ToString + "\"
+        onlyfilerun = ModselLG & CBSelModLG.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
         Refresh()
     End Sub
 
@@ -680,7 +680,7 @@ Partial Public Class MainForm
                 lstbMot.Items.Add(newfile.Replace(ModselMOT, ""))
             Next
         Else
-            Dim onlyfilerun As String = ModselMOT & CBSelModMot.SelectedItem.ToString + "\"
+            Dim onlyfilerun As String = ModselMOT & CBSelModMot.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             lstbMot.Items.Clear()
             For Each foundFile As String In My.Computer.FileSystem.GetFiles _
          (onlyfilerun, FileIO.SearchOption.SearchAllSubDirectories)
@@ -689,7 +689,7 @@ Partial Public Class MainForm
             Next
         End If
 
-        onlyfilerun = ModselMOT & CBSelModMot.SelectedItem.ToString + "\"
+        onlyfilerun = ModselMOT & CBSelModMot.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
         Refresh()
 
     End Sub

@@ -10,7 +10,7 @@ Partial Public Class MainForm
     Private Sub CBProblemSam_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBProblemSam.SelectedIndexChanged
         ' This is built before the Try, so a model must already be selected when a problem is
         ' picked. In the "Select All" case this value is not used.
-        Dim CurrentPath = ModselSam + "\" + CBSelModSam.SelectedItem.ToString + "\"
+        Dim CurrentPath = ModselSam + IO.Path.DirectorySeparatorChar + CBSelModSam.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
         If CBSelModSam.SelectedItem.ToString = "Select All" Then
             Try
                 Dim FI2 As String() = Nothing
@@ -68,7 +68,7 @@ Partial Public Class MainForm
     Private Sub CBProblemLG_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBProblemLG.SelectedIndexChanged
         ' This follows the same rules as the Samsung problem handler. A model must already be
         ' selected, and entries are relative to the folder that was searched.
-        Dim CurrentPath = ModselLG + "\" + CBSelModLG.SelectedItem.ToString + "\"
+        Dim CurrentPath = ModselLG + IO.Path.DirectorySeparatorChar + CBSelModLG.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
         If CBSelModLG.SelectedItem.ToString = "Select All" Then
             Try
                 Dim FI2 As String() = Nothing
@@ -108,7 +108,7 @@ Partial Public Class MainForm
     Private Sub CBProblemMot_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBProblemMot.SelectedIndexChanged
         ' This follows the same rules as the Samsung problem handler. A model must already be
         ' selected, and entries are relative to the folder that was searched.
-        Dim CurrentPath = ModselMOT + "\" + CBSelModMot.SelectedItem.ToString + "\"
+        Dim CurrentPath = ModselMOT + IO.Path.DirectorySeparatorChar + CBSelModMot.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
         If CBSelModMot.SelectedItem.ToString = "Select All" Then
             Try
                 Dim FI2 As String() = Nothing
@@ -158,7 +158,7 @@ Partial Public Class MainForm
 
                 ' onlyfilerun is the prefix that the open and preview handlers join with a list
                 ' entry when a specific model is selected.
-                onlyfilerun = ModselN + Me.CBSelModNokia.SelectedItem.ToString + "\"
+                onlyfilerun = ModselN + Me.CBSelModNokia.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
                 Dim FI2 As String() = Nothing
                 Dim CurrentPath = ModselN
                 Try
@@ -180,8 +180,8 @@ Partial Public Class MainForm
                 Dim FI2 As String() = Nothing
                 ' Entries have this whole prefix removed, so each listed name is relative to the
                 ' model folder.
-                Dim CurrentPath = ModselN + "\" + Me.CBSelModNokia.SelectedItem.ToString + "\"
-                onlyfilerun = ModselN + Me.CBSelModNokia.SelectedItem.ToString + "\"
+                Dim CurrentPath = ModselN + IO.Path.DirectorySeparatorChar + Me.CBSelModNokia.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
+                onlyfilerun = ModselN + Me.CBSelModNokia.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
                 Try
                 FI2 = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
                 If FI2 IsNot Nothing And TBKeywordNokia.Text <> String.Empty Then
@@ -234,8 +234,8 @@ Partial Public Class MainForm
                 ' outer Catch and shows the "Check Model" message.
                 Dim FI2 As String() = Nothing
                 ' The model name is appended directly to ModselSony, with only a trailing
-                ' backslash added. Listed entries have this whole prefix removed.
-                Dim CurrentPath = ModselSony + Me.CBSelModSony.SelectedItem.ToString + "\"
+                ' separator added. Listed entries have this whole prefix removed.
+                Dim CurrentPath = ModselSony + Me.CBSelModSony.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
                 FI2 = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
                 If FI2 IsNot Nothing And TBKeywordSony.Text <> String.Empty Then
                     lstbSony.Items.Clear()
@@ -280,9 +280,9 @@ Partial Public Class MainForm
                 End Try
             Else
                 Dim FI2 As String() = Nothing
-                ' The model name is appended directly to ModselSam, with only a trailing backslash
+                ' The model name is appended directly to ModselSam, with only a trailing separator
                 ' added. A failure here shows the "Check Model" message.
-                Dim CurrentPath = ModselSam + Me.CBSelModSam.SelectedItem.ToString + "\"
+                Dim CurrentPath = ModselSam + Me.CBSelModSam.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
                 FI2 = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
                 If FI2 IsNot Nothing And TBKeywordSam.Text <> String.Empty Then
                     Me.lstbSamsung.Items.Clear()
@@ -325,9 +325,9 @@ Partial Public Class MainForm
                  End Try
             Else
                 Dim FI2 As String() = Nothing
-                ' The model name is appended directly to ModselLG, with only a trailing backslash
+                ' The model name is appended directly to ModselLG, with only a trailing separator
                 ' added. A failure here shows the "Check Model" message.
-                Dim CurrentPath = ModselLG + Me.CBSelModLG.SelectedItem.ToString + "\"
+                Dim CurrentPath = ModselLG + Me.CBSelModLG.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
                 FI2 = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
                 If FI2 IsNot Nothing And TBKeywordLG.Text <> String.Empty Then
                     Me.lstbLG.Items.Clear()
@@ -372,9 +372,9 @@ Partial Public Class MainForm
                 End Try
             Else
                 Dim FI2 As String() = Nothing
-                ' The model name is appended directly to ModselMOT, with only a trailing backslash
+                ' The model name is appended directly to ModselMOT, with only a trailing separator
                 ' added. A failure here shows the "Check Model" message.
-                Dim CurrentPath = ModselMOT + Me.CBSelModMot.SelectedItem.ToString + "\"
+                Dim CurrentPath = ModselMOT + Me.CBSelModMot.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
                 FI2 = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
                 If FI2 IsNot Nothing And TBKeywordMot.Text <> String.Empty Then
                     Me.lstbMot.Items.Clear()
@@ -419,7 +419,7 @@ Partial Public Class MainForm
         Try
             ' This is recomputed from the current model on every click. A later open therefore
             ' uses the model selected now, not the one that was selected when the list was filled.
-            onlyfilerun = ModselN + CBSelModNokia.SelectedItem.ToString + "\"
+            onlyfilerun = ModselN + CBSelModNokia.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModNokia.SelectedItem.ToString = "Select All" Then
                 ' lblFS.Text is set after ImageLocation. If SelectedItem is Nothing, this line
                 ' throws first and the label keeps the previous path.
@@ -442,7 +442,7 @@ Partial Public Class MainForm
     Private Sub lstbNokia_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lstbNokia.SelectedIndexChanged
         startplay.Play()
         Try
-            onlyfilerun = ModselN + CBSelModNokia.SelectedItem.ToString + "\"
+            onlyfilerun = ModselN + CBSelModNokia.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModNokia.SelectedItem.ToString = "Select All" Then
                 Me.PBNokia.ImageLocation = ModselN + lstbNokia.SelectedItem.ToString()
                 lblFS.Text = ModselN + lstbNokia.SelectedItem.ToString()

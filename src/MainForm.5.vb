@@ -18,7 +18,7 @@ Partial Public Class MainForm
             ' ModselSony itself; otherwise it sits in the model's subfolder. With a root of
             ' "D:\Guide\", model "Model1" and item "board.jpg" this gives
             ' "D:\Guide\Model1\board.jpg".
-            OnlyfileRun2 = ModselSony + CBSelModSony.SelectedItem.ToString + "\"
+            OnlyfileRun2 = ModselSony + CBSelModSony.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModSony.SelectedItem.ToString = "Select All" Then
                 ' Opens the file with whatever program Windows associates with its extension.
                 Process.Start(ModselSony + lstbSony.SelectedItem.ToString)
@@ -40,7 +40,7 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub lstbSony_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstbSony.MouseDown
         Try
-            OnlyfileRun2 = ModselSony + CBSelModSony.SelectedItem.ToString + "\"
+            OnlyfileRun2 = ModselSony + CBSelModSony.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModSony.SelectedItem.ToString = "Select All" Then
                 PBSony.ImageLocation = ModselSony + lstbSony.SelectedItem.ToString
                 lblFS.Text = ModselSony + lstbSony.SelectedItem.ToString
@@ -58,7 +58,7 @@ Partial Public Class MainForm
         ' Plays before the Try, so the click sound is heard even when no path can be built.
         startplay.Play()
         Try
-            OnlyfileRun2 = ModselSony + CBSelModSony.SelectedItem.ToString + "\"
+            OnlyfileRun2 = ModselSony + CBSelModSony.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModSony.SelectedItem.ToString = "Select All" Then
                 PBSony.ImageLocation = ModselSony + lstbSony.SelectedItem.ToString
                 lblFS.Text = ModselSony + lstbSony.SelectedItem.ToString
@@ -75,7 +75,7 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub btnOISony_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOISony.Click
         Try
-            OnlyfileRun2 = ModselSony + CBSelModSony.SelectedItem.ToString + "\"
+            OnlyfileRun2 = ModselSony + CBSelModSony.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModSony.SelectedItem.ToString = "Select All" Then
                 Process.Start(ModselSony + lstbSony.SelectedItem.ToString)
             Else
@@ -103,7 +103,7 @@ Partial Public Class MainForm
 #Region "Samsung"
     Private Sub lstbSamsung_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstbSamsung.MouseDoubleClick
         Try
-            Onlyfilerun3 = ModselSam + CBSelModSam.SelectedItem.ToString + "\"
+            Onlyfilerun3 = ModselSam + CBSelModSam.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModSam.SelectedItem.ToString = "Select All" Then
                 Process.Start(ModselSam + lstbSamsung.SelectedItem.ToString)
                 lblFS.Text = ModselSam + lstbSamsung.SelectedItem.ToString
@@ -118,7 +118,7 @@ Partial Public Class MainForm
 
     Private Sub lstbSamsung_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstbSamsung.MouseDown
         Try
-            Onlyfilerun3 = ModselSam + CBSelModSam.SelectedItem.ToString + "\"
+            Onlyfilerun3 = ModselSam + CBSelModSam.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModSam.SelectedItem.ToString = "Select All" Then
                 PBSam.ImageLocation = ModselSam + lstbSamsung.SelectedItem.ToString
                 lblFS.Text = ModselSam + lstbSamsung.SelectedItem.ToString
@@ -135,7 +135,7 @@ Partial Public Class MainForm
     Private Sub lstbSamsung_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstbSamsung.SelectedIndexChanged
         startplay.Play()
         Try
-            Onlyfilerun3 = ModselSam + CBSelModSam.SelectedItem.ToString + "\"
+            Onlyfilerun3 = ModselSam + CBSelModSam.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModSam.SelectedItem.ToString = "Select All" Then
                 PBSam.ImageLocation = ModselSam + lstbSamsung.SelectedItem.ToString
                 lblFS.Text = ModselSam + lstbSamsung.SelectedItem.ToString
@@ -151,7 +151,7 @@ Partial Public Class MainForm
     Private Sub btnOISam_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOISam.Click
         startplay.Play()
         Try
-            Onlyfilerun3 = ModselSam + CBSelModSam.SelectedItem.ToString + "\"
+            Onlyfilerun3 = ModselSam + CBSelModSam.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModSam.SelectedItem.ToString = "Select All" Then
                 Process.Start(ModselSam + lstbSamsung.SelectedItem.ToString)
             Else
@@ -177,7 +177,7 @@ Partial Public Class MainForm
 #Region "LG"
     Private Sub lstbLG_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstbLG.MouseDoubleClick
         Try
-            Onlyfilerun4 = ModselLG + CBSelModLG.SelectedItem.ToString + "\"
+            Onlyfilerun4 = ModselLG + CBSelModLG.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModLG.SelectedItem.ToString = "Select All" Then
                 Process.Start(ModselLG + lstbLG.SelectedItem.ToString)
                 lblFS.Text = ModselLG + lstbLG.SelectedItem.ToString
@@ -192,7 +192,7 @@ Partial Public Class MainForm
 
     Private Sub lstbLG_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstbLG.MouseDown
         Try
-            Onlyfilerun4 = ModselLG + CBSelModLG.SelectedItem.ToString + "\"
+            Onlyfilerun4 = ModselLG + CBSelModLG.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModLG.SelectedItem.ToString = "Select All" Then
                 PBLG.ImageLocation = ModselLG + lstbLG.SelectedItem.ToString
                 lblFS.Text = ModselLG + lstbLG.SelectedItem.ToString
@@ -209,7 +209,7 @@ Partial Public Class MainForm
     Private Sub lstbLG_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstbLG.SelectedIndexChanged
         startplay.Play()
         Try
-            Onlyfilerun4 = ModselLG + CBSelModLG.SelectedItem.ToString + "\"
+            Onlyfilerun4 = ModselLG + CBSelModLG.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModLG.SelectedItem.ToString = "Select All" Then
                 PBLG.ImageLocation = ModselLG + lstbLG.SelectedItem.ToString
                 lblFS.Text = ModselLG + lstbLG.SelectedItem.ToString
@@ -225,7 +225,7 @@ Partial Public Class MainForm
     Private Sub BtnIOLG_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnIOLG.Click
         startplay.Play()
         Try
-            Onlyfilerun4 = ModselLG + CBSelModLG.SelectedItem.ToString + "\"
+            Onlyfilerun4 = ModselLG + CBSelModLG.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModLG.SelectedItem.ToString = "Select All" Then
                 Process.Start(ModselLG + lstbLG.SelectedItem.ToString)
             Else
@@ -251,7 +251,7 @@ Partial Public Class MainForm
 #Region "Motorola"
     Private Sub lstbMot_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstbMot.MouseDoubleClick
         Try
-            OnlyFileRun5 = ModselMOT + CBSelModMot.SelectedItem.ToString + "\"
+            OnlyFileRun5 = ModselMOT + CBSelModMot.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModMot.SelectedItem.ToString = "Select All" Then
                 Process.Start(ModselMOT + lstbMot.SelectedItem.ToString)
                 lblFS.Text = ModselMOT + lstbMot.SelectedItem.ToString
@@ -267,7 +267,7 @@ Partial Public Class MainForm
 
     Private Sub lstbMot_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstbMot.MouseDown
         Try
-            OnlyFileRun5 = ModselMOT + CBSelModMot.SelectedItem.ToString + "\"
+            OnlyFileRun5 = ModselMOT + CBSelModMot.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModMot.SelectedItem.ToString = "Select All" Then
                 PBMot.ImageLocation = ModselMOT + lstbMot.SelectedItem.ToString
                 lblFS.Text = ModselMOT + lstbMot.SelectedItem.ToString
@@ -285,7 +285,7 @@ Partial Public Class MainForm
         startplay.Play()
 
         Try
-            OnlyFileRun5 = ModselMOT + CBSelModMot.SelectedItem.ToString + "\"
+            OnlyFileRun5 = ModselMOT + CBSelModMot.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModMot.SelectedItem.ToString = "Select All" Then
                 PBMot.ImageLocation = ModselMOT + lstbMot.SelectedItem.ToString
                 lblFS.Text = ModselMOT + lstbMot.SelectedItem.ToString
@@ -301,7 +301,7 @@ Partial Public Class MainForm
     Private Sub btnOIMOT_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOIMOT.Click
         startplay.Play()
         Try
-            OnlyFileRun5 = ModselMOT + CBSelModMot.SelectedItem.ToString + "\"
+            OnlyFileRun5 = ModselMOT + CBSelModMot.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModMot.SelectedItem.ToString = "Select All" Then
                 Process.Start(ModselMOT + lstbMot.SelectedItem.ToString)
             Else
@@ -415,6 +415,11 @@ Partial Public Class MainForm
             newPos.Offset(-mouseD.X, -mouseD.Y)
             Location = newPos
         End If
+    End Sub
+    Private Sub PBorder_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PBorder.MouseDown, pbSidePanel.MouseDown
+        ' Starts the drag and keeps the grab point, the offset that PBorder_MouseMove subtracts.
+        drag = True
+        mouseD = New Point(e.X, e.Y)
     End Sub
     Private Sub PBorder_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PBorder.MouseUp, pbSidePanel.MouseUp
         ' Ends the drag, so later mouse moves leave the form where it is.

@@ -62,7 +62,7 @@ Partial Public Class MainForm
     Friend WithEvents LinkLabel3 As LinkLabel
 
     ''' <summary>
-    ''' Application folder as reported by the runtime, normally without a trailing backslash, which
+    ''' Application folder as reported by the runtime, normally without a trailing separator, which
     ''' is why each brand folder name below begins with one.
     ''' </summary>
     Dim FinalHIT As String = My.Application.Info.DirectoryPath
@@ -73,14 +73,14 @@ Partial Public Class MainForm
     Private LstFilesMot As New Generic.List(Of String)
 
     ''' <summary>
-    ''' The leading backslash joins onto FinalHIT and the trailing one leaves the combined path
+    ''' The leading separator joins onto FinalHIT and the trailing one leaves the combined path
     ''' ending in a separator.
     ''' </summary>
-    Dim nokiadirectory As String = "\Nokia\"
-    Dim sonydirectory As String = "\Sonyericsson\"
-    Dim SamDirectory As String = "\Samsung\"
-    Dim LGDirectory As String = "\LG\"
-    Dim MotorolaDirectory As String = "\Motorola\"
+    Dim nokiadirectory As String = IO.Path.DirectorySeparatorChar & "Nokia" & IO.Path.DirectorySeparatorChar
+    Dim sonydirectory As String = IO.Path.DirectorySeparatorChar & "Sonyericsson" & IO.Path.DirectorySeparatorChar
+    Dim SamDirectory As String = IO.Path.DirectorySeparatorChar & "Samsung" & IO.Path.DirectorySeparatorChar
+    Dim LGDirectory As String = IO.Path.DirectorySeparatorChar & "LG" & IO.Path.DirectorySeparatorChar
+    Dim MotorolaDirectory As String = IO.Path.DirectorySeparatorChar & "Motorola" & IO.Path.DirectorySeparatorChar
 
     ''' <summary>
     ''' Field initializers run in the order written, so FinalHIT and the brand folder strings must
