@@ -92,37 +92,38 @@ Partial Public Class MainForm
         End Try
     End Sub 'Directory Search
     ''' <summary>
-    ''' Copies the combo items as strings, so it must run after getdirectoryinfo. It appends, so a
-    ''' second call duplicates every entry.
+    ''' Copies the combo's model names as strings, leaving out the "Select All" that the filter
+    ''' labels put in first, so it must run after getdirectoryinfo. It appends, so a second call
+    ''' duplicates every entry.
     ''' </summary>
     Private Sub listofstring()
         Dim List As String
         For Each List In CBSelModNokia.Items
-            lstFilesNokia.Add(List)
+            If List <> "Select All" Then lstFilesNokia.Add(List)
         Next
     End Sub 'List
     Private Sub listofstring1()
         Dim List As String
         For Each List In CBSelModSony.Items
-            lstFilesSony.Add(List)
+            If List <> "Select All" Then lstFilesSony.Add(List)
         Next
     End Sub 'List
     Private Sub listofstring2()
         Dim List As String
         For Each List In CBSelModSam.Items
-            lstFilesSam.Add(List)
+            If List <> "Select All" Then lstFilesSam.Add(List)
         Next
     End Sub 'List
     Private Sub listofstring3()
         Dim List As String
         For Each List In CBSelModLG.Items
-            lstFilesLG.Add(List)
+            If List <> "Select All" Then lstFilesLG.Add(List)
         Next
     End Sub 'List
     Private Sub listofstring4()
         Dim List As String
         For Each List In CBSelModMot.Items
-            LstFilesMot.Add(List)
+            If List <> "Select All" Then LstFilesMot.Add(List)
         Next
     End Sub 'List
     ''' <summary>

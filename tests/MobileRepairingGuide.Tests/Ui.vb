@@ -1,8 +1,29 @@
 ''' <summary>
-''' Runs each test on its own STA thread. My.Forms keeps one set of default forms per thread, so
-''' every test starts from new forms, made and joined as the program makes them.
+''' Runs every test on one STA thread, as the program runs its forms on one. Each test ends by
+''' disposing its forms, so My.Forms makes new ones, as the program makes them, for the next.
 ''' </summary>
 Friend Module Ui
+
+    ''' <summary>
+    ''' With no sound card, Mono plays each click sound on a thread that never ends and takes a
+    ''' core; ALSA's null device lets every sound end at once.
+    ''' </summary>
+    Sub New()
+        Dim config = IO.Path.Combine(IO.Path.GetTempPath(), "alsa-null.conf")
+        IO.File.WriteAllText(config, "pcm.!default { type null }")
+        Environment.SetEnvironmentVariable("ALSA_CONFIG_PATH", config)
+        Dim thread As New Threading.Thread(
+            Sub()
+                For Each job In Work.GetConsumingEnumerable()
+                    job()
+                Next
+            End Sub)
+        thread.SetApartmentState(Threading.ApartmentState.STA)
+        thread.IsBackground = True
+        thread.Start()
+    End Sub
+
+    Private ReadOnly Work As New Concurrent.BlockingCollection(Of Action)
 
     Friend ReadOnly Property Guides As String
         Get
@@ -46,7 +67,8 @@ Friend Module Ui
     ''' <summary>Lays out the paths and runs the test on the main form, shown as the program shows it.</summary>
     Friend Sub Run(paths As String(), test As Action(Of MainForm))
         Dim failure As Exception = Nothing
-        Dim thread As New Threading.Thread(
+        Dim finished As New Threading.ManualResetEventSlim()
+        Work.Add(
             Sub()
                 Try
                     Lay(paths)
@@ -60,19 +82,17 @@ Friend Module Ui
                     For Each open In Application.OpenForms.Cast(Of Form).ToList()
                         open.Dispose()
                     Next
+                    finished.Set()
                 End Try
             End Sub)
-        thread.SetApartmentState(Threading.ApartmentState.STA)
-        thread.IsBackground = True
-        thread.Start()
         ' A message box or dialog would wait for a user: such a test fails instead of hanging.
-        If Not thread.Join(TimeSpan.FromMinutes(1)) Then Throw New TimeoutException("The test waits on a window.")
+        If Not finished.Wait(TimeSpan.FromMinutes(1)) Then Throw New TimeoutException("The test waits on a window.")
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
-    ''' <summary>Handles window messages until the condition holds or ten seconds pass.</summary>
-    Friend Function Pump(condition As Func(Of Boolean)) As Boolean
-        Dim deadline = Now.AddSeconds(10)
+    ''' <summary>Handles window messages until the condition holds or the seconds pass.</summary>
+    Friend Function Pump(condition As Func(Of Boolean), Optional seconds As Integer = 10) As Boolean
+        Dim deadline = Now.AddSeconds(seconds)
         Do Until condition() OrElse Now > deadline
             Application.DoEvents()
             Threading.Thread.Sleep(5)
