@@ -740,6 +740,7 @@ Partial Class MainForm
         Me.PBMot.Name = "PBMot"
         Me.PBMot.Size = New System.Drawing.Size(538, 442)
         Me.PBMot.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.PBMot.WaitOnLoad = True
         Me.PBMot.TabIndex = 45
         Me.PBMot.TabStop = False
         '
@@ -1201,6 +1202,7 @@ Partial Class MainForm
         Me.PBLG.Name = "PBLG"
         Me.PBLG.Size = New System.Drawing.Size(538, 442)
         Me.PBLG.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.PBLG.WaitOnLoad = True
         Me.PBLG.TabIndex = 45
         Me.PBLG.TabStop = False
         '
@@ -1556,6 +1558,7 @@ Partial Class MainForm
         Me.PBSam.Name = "PBSam"
         Me.PBSam.Size = New System.Drawing.Size(538, 442)
         Me.PBSam.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.PBSam.WaitOnLoad = True
         Me.PBSam.TabIndex = 45
         Me.PBSam.TabStop = False
         '
@@ -1776,6 +1779,7 @@ Partial Class MainForm
         Me.PBSony.Name = "PBSony"
         Me.PBSony.Size = New System.Drawing.Size(538, 442)
         Me.PBSony.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.PBSony.WaitOnLoad = True
         Me.PBSony.TabIndex = 45
         Me.PBSony.TabStop = False
         '
@@ -2412,6 +2416,7 @@ Partial Class MainForm
         Me.PBNokia.Name = "PBNokia"
         Me.PBNokia.Size = New System.Drawing.Size(538, 442)
         Me.PBNokia.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.PBNokia.WaitOnLoad = True
         Me.PBNokia.TabIndex = 45
         Me.PBNokia.TabStop = False
         '

@@ -11,6 +11,7 @@ Public Class BrowseTests
                 form.CBSelModNokia.SelectedItem = "N95"
                 Assert.Equal({Native("Charging/No Power.png"), "Mic Fault.png"}, Items(form.lstbNokia).OrderBy(Function(name) name))
                 form.lstbNokia.SelectedItem = "Mic Fault.png"
+                Raise(form.lstbNokia, "MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
                 Assert.Equal(IO.Path.Combine(Guides, "Nokia", "N95", "Mic Fault.png"), form.lblFS.Text)
                 Assert.True(Pump(Function() form.PBNokia.Image IsNot Nothing AndAlso form.PBNokia.Image.Width = 3))
             End Sub)
