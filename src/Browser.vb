@@ -47,9 +47,10 @@ Public Class Browser
     End Sub
 
     Private Sub Browser_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        ' Every close request is cancelled, so the window never closes through the usual routes
-        ' such as Alt+F4; closebtn disposes it instead.
-        e.Cancel = True
+        ' Every close request by the user is cancelled, so the window never closes through the
+        ' usual routes such as Alt+F4; closebtn disposes it instead. A shutdown, log-off or exit
+        ' request still closes it.
+        If e.CloseReason = CloseReason.UserClosing Then e.Cancel = True
     End Sub
 
     ''' <summary>

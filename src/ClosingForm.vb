@@ -15,8 +15,9 @@ Public Class ClosingForm
     End Sub
 
     Private Sub ClosingForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Every close is cancelled; this form goes away only through Dispose once fully faded.
-        e.Cancel = True
+        ' A user's close is cancelled; this form goes away through Dispose once fully faded, or
+        ' with a shutdown, log-off or exit request.
+        If e.CloseReason = CloseReason.UserClosing Then e.Cancel = True
     End Sub
 
     Private Sub ClosingForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

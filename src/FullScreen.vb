@@ -1,10 +1,11 @@
 Public Class FullScreen
 
     ''' <summary>
-    ''' Every close request is cancelled, so this window only goes away through the FSClose button.
+    ''' A user's close request is cancelled, so the user closes this window through the FSClose
+    ''' button. A shutdown, log-off or exit request still closes it.
     ''' </summary>
     Private Sub FullScreen_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        e.Cancel = True
+        If e.CloseReason = CloseReason.UserClosing Then e.Cancel = True
     End Sub
 
     Private Sub FullScreen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -11,10 +11,11 @@ Public Class Greating
     End Sub
 
     ''' <summary>
-    ''' Close requests are refused, so only the shrink timer's Dispose removes this screen.
+    ''' A user's close requests are refused, so the shrink timer's Dispose removes this screen. A
+    ''' shutdown, log-off or exit request still closes it.
     ''' </summary>
     Private Sub Greating_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        e.Cancel = True
+        If e.CloseReason = CloseReason.UserClosing Then e.Cancel = True
     End Sub
 
     Private Sub Greating_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -181,8 +181,8 @@ Partial Public Class MainForm
         Dim sourceDirectory As String = ModselN + IO.Path.DirectorySeparatorChar + CBSelModNokia.SelectedItem.ToString() + IO.Path.DirectorySeparatorChar
         Dim txtFiles() As String
         If CBSelModNokia.SelectedItem.ToString = "Select All" Then
-            ' Any exception in this branch, such as a missing or unreadable root folder, is
-            ' discarded, and the list keeps what it showed before.
+            ' Any exception in this branch, such as a missing or unreadable root folder, empties
+            ' the list and shows its reason.
             Try
                 txtFiles = Nothing
                 ' AllDirectories returns full paths from every subfolder, which is why the root is
@@ -210,6 +210,8 @@ Partial Public Class MainForm
                     Next
                 End If
             Catch ex As Exception
+                lstbNokia.Items.Clear()
+                MsgBox(ex.Message)
             End Try
         Else
             Dim fileNames() As String
@@ -373,9 +375,12 @@ Partial Public Class MainForm
                     Next
                 End If
             Catch ex As Exception
+                lstbSony.Items.Clear()
+                MsgBox(ex.Message)
             End Try
         Else
-            ' This branch is wrapped as well, so a failed search leaves the Sony list unchanged.
+            ' This branch is wrapped as well, so a failed search empties the Sony list and shows
+            ' its reason.
             Try
                 fileNames = Nothing
                 fileNames = Directory.GetFiles(sourceDirectory, "*.*", SearchOption.AllDirectories)
@@ -390,6 +395,8 @@ Partial Public Class MainForm
                     Next
                 End If
             Catch ex As Exception
+                lstbSony.Items.Clear()
+                MsgBox(ex.Message)
 
             End Try
         End If

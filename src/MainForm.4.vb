@@ -15,8 +15,7 @@ Partial Public Class MainForm
             Try
                 Dim FI2 As String() = Nothing
                 ' Every file in every subfolder is searched, not only images. Any failure here,
-                ' such as a missing or unreadable folder, is swallowed and the list keeps its
-                ' previous contents.
+                ' such as a missing or unreadable folder, empties the list and shows its reason.
                 FI2 = Directory.GetFiles(ModselSam, "*.*", SearchOption.AllDirectories)
                 ' With And rather than AndAlso, both sides are always evaluated. An empty problem
                 ' text leaves the previous list untouched. A search with no matches leaves the
@@ -44,6 +43,8 @@ Partial Public Class MainForm
                     Next i
                 End If
             Catch ex As Exception
+                lstbSamsung.Items.Clear()
+                MsgBox(ex.Message)
             End Try
         Else
             Try
@@ -60,6 +61,8 @@ Partial Public Class MainForm
                     Next i
                 End If
             Catch ex As Exception
+                lstbSamsung.Items.Clear()
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub
@@ -84,6 +87,8 @@ Partial Public Class MainForm
                     Next i
                 End If
             Catch ex As Exception
+                lstbLG.Items.Clear()
+                MsgBox(ex.Message)
             End Try
         Else
             Try
@@ -100,6 +105,8 @@ Partial Public Class MainForm
                     Next i
                 End If
             Catch ex As Exception
+                lstbLG.Items.Clear()
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub
@@ -124,6 +131,8 @@ Partial Public Class MainForm
                     Next i
                 End If
             Catch ex As Exception
+                lstbMot.Items.Clear()
+                MsgBox(ex.Message)
             End Try
         Else
             Try
@@ -140,6 +149,8 @@ Partial Public Class MainForm
                     Next i
                 End If
             Catch ex As Exception
+                lstbMot.Items.Clear()
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub
@@ -407,6 +418,8 @@ Partial Public Class MainForm
                 lblFS.Text = onlyfilerun + lstbNokia.SelectedItem.ToString()
             End If
 
+        Catch ex As System.ComponentModel.Win32Exception
+            MsgBox(ex.Message)
         Catch ex As Exception
 
         End Try
@@ -470,6 +483,8 @@ Partial Public Class MainForm
                 System.Diagnostics.Process.Start(onlyfilerun + lstbNokia.SelectedItem.ToString())
 
             End If
+        Catch ex As System.ComponentModel.Win32Exception
+            MsgBox(ex.Message)
         Catch ex As Exception
 
         End Try

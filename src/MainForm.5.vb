@@ -11,8 +11,8 @@ Partial Public Class MainForm
 #Region "Sony"
     Private Sub lstbSony_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstbSony.MouseDoubleClick
         ' If no model is chosen or no image is selected, SelectedItem is Nothing and ToString
-        ' throws. The empty Catch drops that, and a failing Process.Start too, so the handler then
-        ' only refreshes the picture box.
+        ' throws. The empty Catch drops that, so the handler then only refreshes the picture box.
+        ' A file that can't be opened shows the system's reason instead.
         Try
             ' There are two path shapes. With "Select All" the item name is taken relative to
             ' ModselSony itself; otherwise it sits in the model's subfolder. With a root of
@@ -29,6 +29,8 @@ Partial Public Class MainForm
                 Process.Start(OnlyfileRun2 + lstbSony.SelectedItem.ToString)
                 lblFS.Text = OnlyfileRun2 + lstbSony.SelectedItem.ToString
             End If
+        Catch ex As System.ComponentModel.Win32Exception
+            MsgBox(ex.Message)
         Catch ex As Exception
 
         End Try
@@ -81,6 +83,8 @@ Partial Public Class MainForm
             Else
                 Process.Start(OnlyfileRun2 + lstbSony.SelectedItem.ToString)
             End If
+        Catch ex As System.ComponentModel.Win32Exception
+            MsgBox(ex.Message)
         Catch ex As Exception
 
         End Try
@@ -111,6 +115,8 @@ Partial Public Class MainForm
                 Process.Start(Onlyfilerun3 + lstbSamsung.SelectedItem.ToString)
                 lblFS.Text = Onlyfilerun3 + lstbSamsung.SelectedItem.ToString
             End If
+        Catch ex As System.ComponentModel.Win32Exception
+            MsgBox(ex.Message)
         Catch ex As Exception
         End Try
         PBSam.Refresh()
@@ -157,6 +163,8 @@ Partial Public Class MainForm
             Else
                 Process.Start(Onlyfilerun3 + lstbSamsung.SelectedItem.ToString)
             End If
+        Catch ex As System.ComponentModel.Win32Exception
+            MsgBox(ex.Message)
         Catch ex As Exception
 
         End Try
@@ -185,6 +193,8 @@ Partial Public Class MainForm
                 Process.Start(Onlyfilerun4 + lstbLG.SelectedItem.ToString)
                 lblFS.Text = Onlyfilerun4 + lstbLG.SelectedItem.ToString
             End If
+        Catch ex As System.ComponentModel.Win32Exception
+            MsgBox(ex.Message)
         Catch ex As Exception
         End Try
         PBLG.Refresh()
@@ -231,6 +241,8 @@ Partial Public Class MainForm
             Else
                 Process.Start(Onlyfilerun4 + lstbLG.SelectedItem.ToString)
             End If
+        Catch ex As System.ComponentModel.Win32Exception
+            MsgBox(ex.Message)
         Catch ex As Exception
 
         End Try
@@ -259,6 +271,8 @@ Partial Public Class MainForm
                 Process.Start(OnlyFileRun5 + lstbMot.SelectedItem.ToString)
                 lblFS.Text = OnlyFileRun5 + lstbMot.SelectedItem.ToString
             End If
+        Catch ex As System.ComponentModel.Win32Exception
+            MsgBox(ex.Message)
         Catch ex As Exception
 
         End Try
@@ -307,6 +321,8 @@ Partial Public Class MainForm
             Else
                 Process.Start(OnlyFileRun5 + lstbMot.SelectedItem.ToString)
             End If
+        Catch ex As System.ComponentModel.Win32Exception
+            MsgBox(ex.Message)
         Catch ex As Exception
 
         End Try
@@ -401,10 +417,10 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub MainForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Every close request on this form is cancelled, including Alt+F4 and the title bar
+        ' Every close request by the user is cancelled, including Alt+F4 and the title bar
         ' button. Closing goes through closebtn, which hides the form and shows ClosingForm
-        ' instead.
-        e.Cancel = True
+        ' instead. A shutdown, log-off or exit request still closes the form.
+        If e.CloseReason = CloseReason.UserClosing Then e.Cancel = True
     End Sub
     Private Sub PBorder_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PBorder.MouseMove, pbSidePanel.MouseMove
         If drag Then

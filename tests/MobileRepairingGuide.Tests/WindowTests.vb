@@ -26,6 +26,19 @@ Public Class WindowTests
     End Sub
 
     <Fact>
+    Public Sub OnlyTheUsersCloseIsRefusedAndAnExitRequestClosesEveryWindow()
+        Run({}, Sub(form)
+                    form.Close()
+                    Assert.True(form.Visible)
+                    Dim request As New ComponentModel.CancelEventArgs()
+                    Application.Exit(request)
+                    Assert.False(request.Cancel)
+                    Assert.True(form.IsDisposed)
+                    Assert.Empty(Application.OpenForms)
+                End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EnterShrinksTheSplashAwayAndDisposesIt()
         Run({}, Sub(form)
                     Dim splash = Forms.Greating
