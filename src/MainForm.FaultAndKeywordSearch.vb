@@ -1,10 +1,8 @@
 Option Infer On
 
 Imports System.IO
-Imports System.Media
 
 Partial Public Class MainForm
-    Inherits System.Windows.Forms.Form
 
     '$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$ Samsung Start $$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$$
     Private Sub CBProblemSam_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBProblemSam.SelectedIndexChanged

@@ -1,12 +1,4 @@
-Imports System
-Imports Microsoft.VisualBasic
-Imports System.Media.SoundPlayer
-Imports System.Security.Permissions
-Imports System.Windows.Forms.Control
-
-
 Partial Public Class MainForm
-    Inherits System.Windows.Forms.Form
 
 #Region "Sony"
     Private Sub lstbSony_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstbSony.MouseDoubleClick

@@ -1,5 +1,4 @@
 Partial Class MainForm
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents lstbLG As System.Windows.Forms.ListBox
     Friend WithEvents p1lg As System.Windows.Forms.Panel

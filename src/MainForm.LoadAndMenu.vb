@@ -1,5 +1,4 @@
 Partial Public Class MainForm
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Resets every brand button to the unselected look; click handlers call this first and then

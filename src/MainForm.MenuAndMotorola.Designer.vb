@@ -1,5 +1,4 @@
 Partial Class MainForm
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents btn_sony As System.Windows.Forms.Button
     Friend WithEvents btn_sam As System.Windows.Forms.Button

@@ -1,5 +1,4 @@
 Partial Class MainForm
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents btnsamU As System.Windows.Forms.Button
     Friend WithEvents btnM As System.Windows.Forms.Button

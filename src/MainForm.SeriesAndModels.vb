@@ -1,9 +1,5 @@
 Imports System.IO
 Partial Public Class MainForm
-    Inherits System.Windows.Forms.Form
-
-#Region "Global variable"
-#End Region
 
 #Region "Main panal selection"
 

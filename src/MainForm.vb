@@ -1,23 +1,9 @@
-Imports System.Text
-Imports AxWMPLib
-Imports System.Diagnostics
-
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
-
-    'Extra for Motorola
-
-    'Extra For LG
-
-
-    ' Extra For Samsung
-
-    'Extra for Sony
 
     'Extra for Nokia
 
