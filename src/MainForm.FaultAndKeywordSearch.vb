@@ -11,18 +11,18 @@ Partial Public Class MainForm
         Dim CurrentPath = ModselSam + IO.Path.DirectorySeparatorChar + CBSelModSam.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
         If CBSelModSam.SelectedItem.ToString = "Select All" Then
             Try
-                Dim FI2 As String() = Nothing
+                Dim foundFiles As String() = Nothing
                 ' Every file in every subfolder is searched, not only images. Any failure here,
                 ' such as a missing or unreadable folder, empties the list and shows its reason.
-                FI2 = Directory.GetFiles(ModselSam, "*.*", SearchOption.AllDirectories)
+                foundFiles = Directory.GetFiles(ModselSam, "*.*", SearchOption.AllDirectories)
                 ' With And rather than AndAlso, both sides are always evaluated. An empty problem
                 ' text leaves the previous list untouched. A search with no matches leaves the
                 ' list cleared and empty.
-                If FI2 IsNot Nothing And CBProblemSam.SelectedItem.ToString <> String.Empty Then
+                If foundFiles IsNot Nothing And CBProblemSam.SelectedItem.ToString <> String.Empty Then
                     lstbSamsung.Items.Clear()
                     ' For an empty folder GetUpperBound(0) is -1, so the loop body never runs.
-                    For i = 0 To FI2.GetUpperBound(0)
-                        filePathAndFilename = FI2(i).ToLower
+                    For i = 0 To foundFiles.GetUpperBound(0)
+                        filePathAndFilename = foundFiles(i).ToLower
                         ' The space-free copy lets a keyword typed without spaces still match a
                         ' spaced name, so "chargingfault" matches "...\Charging Fault.jpg". The
                         ' keyword keeps its own spaces, so "charging fault" matches only the
@@ -36,7 +36,7 @@ Partial Public Class MainForm
                             ' and file "D:\Guides\Samsung\J5\Charging Fault.jpg" list as
                             ' "\J5\Charging Fault.jpg". Replace is case-sensitive and removes
                             ' every occurrence of the root, not only the leading one.
-                            lstbSamsung.Items.Add(FI2(i).Replace(ModselSam, ""))
+                            lstbSamsung.Items.Add(foundFiles(i).Replace(ModselSam, ""))
                         End If
                     Next i
                 End If
@@ -46,15 +46,15 @@ Partial Public Class MainForm
             End Try
         Else
             Try
-                Dim FI2 As String() = Nothing
-                FI2 = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
-                If FI2 IsNot Nothing And CBProblemSam.SelectedItem.ToString <> String.Empty Then
+                Dim foundFiles As String() = Nothing
+                foundFiles = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
+                If foundFiles IsNot Nothing And CBProblemSam.SelectedItem.ToString <> String.Empty Then
                     lstbSamsung.Items.Clear()
-                    For i = 0 To FI2.GetUpperBound(0)
-                        filePathAndFilename = FI2(i).ToLower
+                    For i = 0 To foundFiles.GetUpperBound(0)
+                        filePathAndFilename = foundFiles(i).ToLower
                         filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
                         If filePathAndFilename.Contains(CBProblemSam.SelectedItem.ToString.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(CBProblemSam.SelectedItem.ToString.ToLower) Then
-                            lstbSamsung.Items.Add(FI2(i).Replace(CurrentPath, ""))
+                            lstbSamsung.Items.Add(foundFiles(i).Replace(CurrentPath, ""))
                         End If
                     Next i
                 End If
@@ -72,15 +72,15 @@ Partial Public Class MainForm
         Dim CurrentPath = ModselLG + IO.Path.DirectorySeparatorChar + CBSelModLG.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
         If CBSelModLG.SelectedItem.ToString = "Select All" Then
             Try
-                Dim FI2 As String() = Nothing
-                FI2 = Directory.GetFiles(ModselLG, "*.*", SearchOption.AllDirectories)
-                If FI2 IsNot Nothing And CBProblemLG.SelectedItem.ToString <> String.Empty Then
+                Dim foundFiles As String() = Nothing
+                foundFiles = Directory.GetFiles(ModselLG, "*.*", SearchOption.AllDirectories)
+                If foundFiles IsNot Nothing And CBProblemLG.SelectedItem.ToString <> String.Empty Then
                     lstbLG.Items.Clear()
-                    For i = 0 To FI2.GetUpperBound(0)
-                        filePathAndFilename = FI2(i).ToLower
+                    For i = 0 To foundFiles.GetUpperBound(0)
+                        filePathAndFilename = foundFiles(i).ToLower
                         filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
                         If filePathAndFilename.Contains(CBProblemLG.SelectedItem.ToString.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(CBProblemLG.SelectedItem.ToString.ToLower) Then
-                            lstbLG.Items.Add(FI2(i).Replace(ModselLG, ""))
+                            lstbLG.Items.Add(foundFiles(i).Replace(ModselLG, ""))
                         End If
                     Next i
                 End If
@@ -90,15 +90,15 @@ Partial Public Class MainForm
             End Try
         Else
             Try
-                Dim FI2 As String() = Nothing
-                FI2 = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
-                If FI2 IsNot Nothing And CBProblemLG.SelectedItem.ToString <> String.Empty Then
+                Dim foundFiles As String() = Nothing
+                foundFiles = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
+                If foundFiles IsNot Nothing And CBProblemLG.SelectedItem.ToString <> String.Empty Then
                     lstbLG.Items.Clear()
-                    For i = 0 To FI2.GetUpperBound(0)
-                        filePathAndFilename = FI2(i).ToLower
+                    For i = 0 To foundFiles.GetUpperBound(0)
+                        filePathAndFilename = foundFiles(i).ToLower
                         filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
                         If filePathAndFilename.Contains(CBProblemLG.SelectedItem.ToString.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(CBProblemLG.SelectedItem.ToString.ToLower) Then
-                            lstbLG.Items.Add(FI2(i).Replace(CurrentPath, ""))
+                            lstbLG.Items.Add(foundFiles(i).Replace(CurrentPath, ""))
                         End If
                     Next i
                 End If
@@ -116,15 +116,15 @@ Partial Public Class MainForm
         Dim CurrentPath = ModselMOT + IO.Path.DirectorySeparatorChar + CBSelModMot.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
         If CBSelModMot.SelectedItem.ToString = "Select All" Then
             Try
-                Dim FI2 As String() = Nothing
-                FI2 = Directory.GetFiles(ModselMOT, "*.*", SearchOption.AllDirectories)
-                If FI2 IsNot Nothing And CBProblemMot.SelectedItem.ToString <> String.Empty Then
+                Dim foundFiles As String() = Nothing
+                foundFiles = Directory.GetFiles(ModselMOT, "*.*", SearchOption.AllDirectories)
+                If foundFiles IsNot Nothing And CBProblemMot.SelectedItem.ToString <> String.Empty Then
                     lstbMot.Items.Clear()
-                    For i = 0 To FI2.GetUpperBound(0)
-                        filePathAndFilename = FI2(i).ToLower
+                    For i = 0 To foundFiles.GetUpperBound(0)
+                        filePathAndFilename = foundFiles(i).ToLower
                         filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
                         If filePathAndFilename.Contains(CBProblemMot.SelectedItem.ToString.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(CBProblemMot.SelectedItem.ToString.ToLower) Then
-                            lstbMot.Items.Add(FI2(i).Replace(ModselMOT, ""))
+                            lstbMot.Items.Add(foundFiles(i).Replace(ModselMOT, ""))
                         End If
                     Next i
                 End If
@@ -134,15 +134,15 @@ Partial Public Class MainForm
             End Try
         Else
             Try
-                Dim FI2 As String() = Nothing
-                FI2 = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
-                If FI2 IsNot Nothing And CBProblemMot.SelectedItem.ToString <> String.Empty Then
+                Dim foundFiles As String() = Nothing
+                foundFiles = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
+                If foundFiles IsNot Nothing And CBProblemMot.SelectedItem.ToString <> String.Empty Then
                     lstbMot.Items.Clear()
-                    For i = 0 To FI2.GetUpperBound(0)
-                        filePathAndFilename = FI2(i).ToLower
+                    For i = 0 To foundFiles.GetUpperBound(0)
+                        filePathAndFilename = foundFiles(i).ToLower
                         filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
                         If filePathAndFilename.Contains(CBProblemMot.SelectedItem.ToString.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(CBProblemMot.SelectedItem.ToString.ToLower) Then
-                            lstbMot.Items.Add(FI2(i).Replace(CurrentPath, ""))
+                            lstbMot.Items.Add(foundFiles(i).Replace(CurrentPath, ""))
                         End If
                     Next i
                 End If
@@ -168,38 +168,38 @@ Partial Public Class MainForm
                 ' onlyfilerun is the prefix that the open and preview handlers join with a list
                 ' entry when a specific model is selected.
                 onlyfilerun = ModselN + Me.CBSelModNokia.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
-                Dim FI2 As String() = Nothing
+                Dim foundFiles As String() = Nothing
                 Dim CurrentPath = ModselN
                 Try
-                FI2 = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
+                foundFiles = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
                 ' With an empty keyword the list is not cleared and the previous results stay.
-                If FI2 IsNot Nothing And TBKeywordNokia.Text <> String.Empty Then
+                If foundFiles IsNot Nothing And TBKeywordNokia.Text <> String.Empty Then
                     lstbNokia.Items.Clear()
-                        For i = 0 To FI2.GetUpperBound(0)
-                            filePathAndFilename = FI2(i).ToLower
+                        For i = 0 To foundFiles.GetUpperBound(0)
+                            filePathAndFilename = foundFiles(i).ToLower
                             filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
                         If filePathAndFilename.Contains(TBKeywordNokia.Text.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(TBKeywordNokia.Text.ToLower) Then
-                            lstbNokia.Items.Add(FI2(i).Replace(CurrentPath, ""))
+                            lstbNokia.Items.Add(foundFiles(i).Replace(CurrentPath, ""))
                         End If
                     Next i
                 End If
                 Catch ex As Exception
                 End Try
             Else
-                Dim FI2 As String() = Nothing
+                Dim foundFiles As String() = Nothing
                 ' Entries have this whole prefix removed, so each listed name is relative to the
                 ' model folder.
                 Dim CurrentPath = ModselN + IO.Path.DirectorySeparatorChar + Me.CBSelModNokia.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
                 onlyfilerun = ModselN + Me.CBSelModNokia.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
                 Try
-                FI2 = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
-                If FI2 IsNot Nothing And TBKeywordNokia.Text <> String.Empty Then
+                foundFiles = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
+                If foundFiles IsNot Nothing And TBKeywordNokia.Text <> String.Empty Then
                     lstbNokia.Items.Clear()
-                        For i = 0 To FI2.GetUpperBound(0)
-                            filePathAndFilename = FI2(i).ToLower
+                        For i = 0 To foundFiles.GetUpperBound(0)
+                            filePathAndFilename = foundFiles(i).ToLower
                             filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
                         If filePathAndFilename.Contains(TBKeywordNokia.Text.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(TBKeywordNokia.Text.ToLower) Then
-                            lstbNokia.Items.Add(FI2(i).Replace(CurrentPath, ""))
+                            lstbNokia.Items.Add(foundFiles(i).Replace(CurrentPath, ""))
                         End If
                     Next i
                 End If
@@ -222,16 +222,16 @@ Partial Public Class MainForm
             If CBSelModSony.SelectedItem.ToString = "Select All" Then
                 Try
                     Dim CurrentPath = ModselSony
-                    Dim FI2 As String() = Nothing
-                    FI2 = Directory.GetFiles(ModselSony, "*.*", SearchOption.AllDirectories)
-                    If FI2 IsNot Nothing And TBKeywordSony.Text <> String.Empty Then
+                    Dim foundFiles As String() = Nothing
+                    foundFiles = Directory.GetFiles(ModselSony, "*.*", SearchOption.AllDirectories)
+                    If foundFiles IsNot Nothing And TBKeywordSony.Text <> String.Empty Then
                         lstbSony.Items.Clear()
-                        For i = 0 To FI2.GetUpperBound(0)
+                        For i = 0 To foundFiles.GetUpperBound(0)
 
-                            filePathAndFilename = FI2(i).ToLower
+                            filePathAndFilename = foundFiles(i).ToLower
                             filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
                             If filePathAndFilename.Contains(TBKeywordSony.Text.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(TBKeywordSony.Text.ToLower) Then
-                                lstbSony.Items.Add(FI2(i).Replace(ModselSony, ""))
+                                lstbSony.Items.Add(foundFiles(i).Replace(ModselSony, ""))
                             End If
                         Next i
                     End If
@@ -241,19 +241,19 @@ Partial Public Class MainForm
             Else
                 ' This branch has no inner Try. A missing or unreadable model folder goes to the
                 ' outer Catch and shows the "Check Model" message.
-                Dim FI2 As String() = Nothing
+                Dim foundFiles As String() = Nothing
                 ' The model name is appended directly to ModselSony, with only a trailing
                 ' separator added. Listed entries have this whole prefix removed.
                 Dim CurrentPath = ModselSony + Me.CBSelModSony.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
-                FI2 = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
-                If FI2 IsNot Nothing And TBKeywordSony.Text <> String.Empty Then
+                foundFiles = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
+                If foundFiles IsNot Nothing And TBKeywordSony.Text <> String.Empty Then
                     lstbSony.Items.Clear()
-                    For i = 0 To FI2.GetUpperBound(0)
+                    For i = 0 To foundFiles.GetUpperBound(0)
 
-                        filePathAndFilename = FI2(i).ToLower
+                        filePathAndFilename = foundFiles(i).ToLower
                         filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
                         If filePathAndFilename.Contains(TBKeywordSony.Text.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(TBKeywordSony.Text.ToLower) Then
-                            lstbSony.Items.Add(FI2(i).Replace(CurrentPath, ""))
+                            lstbSony.Items.Add(foundFiles(i).Replace(CurrentPath, ""))
                         End If
                     Next i
                 End If
@@ -272,15 +272,15 @@ Partial Public Class MainForm
             If CBSelModSam.SelectedItem.ToString = "Select All" Then
                 Try
                     Dim CurrentPath = ModselSam
-                    Dim FI2 As String() = Nothing
-                    FI2 = Directory.GetFiles(ModselSam, "*.*", SearchOption.AllDirectories)
-                    If FI2 IsNot Nothing And TBKeywordSam.Text <> String.Empty Then
+                    Dim foundFiles As String() = Nothing
+                    foundFiles = Directory.GetFiles(ModselSam, "*.*", SearchOption.AllDirectories)
+                    If foundFiles IsNot Nothing And TBKeywordSam.Text <> String.Empty Then
                         Me.lstbSamsung.Items.Clear()
-                        For i = 0 To FI2.GetUpperBound(0)
-                            filePathAndFilename = FI2(i).ToLower
+                        For i = 0 To foundFiles.GetUpperBound(0)
+                            filePathAndFilename = foundFiles(i).ToLower
                             filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
                             If filePathAndFilename.Contains(TBKeywordSam.Text.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(TBKeywordSam.Text.ToLower) Then
-                                lstbSamsung.Items.Add(FI2(i).Replace(ModselSam, ""))
+                                lstbSamsung.Items.Add(foundFiles(i).Replace(ModselSam, ""))
                             End If
                         Next i
                     End If
@@ -288,18 +288,18 @@ Partial Public Class MainForm
 
                 End Try
             Else
-                Dim FI2 As String() = Nothing
+                Dim foundFiles As String() = Nothing
                 ' The model name is appended directly to ModselSam, with only a trailing separator
                 ' added. A failure here shows the "Check Model" message.
                 Dim CurrentPath = ModselSam + Me.CBSelModSam.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
-                FI2 = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
-                If FI2 IsNot Nothing And TBKeywordSam.Text <> String.Empty Then
+                foundFiles = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
+                If foundFiles IsNot Nothing And TBKeywordSam.Text <> String.Empty Then
                     Me.lstbSamsung.Items.Clear()
-                    For i = 0 To FI2.GetUpperBound(0)
-                        filePathAndFilename = FI2(i).ToLower
+                    For i = 0 To foundFiles.GetUpperBound(0)
+                        filePathAndFilename = foundFiles(i).ToLower
                         filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
                         If filePathAndFilename.Contains(TBKeywordSam.Text.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(TBKeywordSam.Text.ToLower) Then
-                            lstbSamsung.Items.Add(FI2(i).Replace(CurrentPath, ""))
+                            lstbSamsung.Items.Add(foundFiles(i).Replace(CurrentPath, ""))
                         End If
                     Next i
                 End If
@@ -318,33 +318,33 @@ Partial Public Class MainForm
             If CBSelModLG.SelectedItem.ToString = "Select All" Then
                 Try
                     Dim CurrentPath = ModselLG
-                    Dim FI2 As String() = Nothing
-                    FI2 = Directory.GetFiles(ModselLG, "*.*", SearchOption.AllDirectories)
-                    If FI2 IsNot Nothing And TBKeywordLG.Text <> String.Empty Then
+                    Dim foundFiles As String() = Nothing
+                    foundFiles = Directory.GetFiles(ModselLG, "*.*", SearchOption.AllDirectories)
+                    If foundFiles IsNot Nothing And TBKeywordLG.Text <> String.Empty Then
                         Me.lstbLG.Items.Clear()
-                        For i = 0 To FI2.GetUpperBound(0)
-                            filePathAndFilename = FI2(i).ToLower
+                        For i = 0 To foundFiles.GetUpperBound(0)
+                            filePathAndFilename = foundFiles(i).ToLower
                             filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
                             If filePathAndFilename.Contains(TBKeywordLG.Text.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(TBKeywordLG.Text.ToLower) Then
-                                lstbLG.Items.Add(FI2(i).Replace(ModselLG, ""))
+                                lstbLG.Items.Add(foundFiles(i).Replace(ModselLG, ""))
                             End If
                         Next i
                     End If
                 Catch ex As Exception
                  End Try
             Else
-                Dim FI2 As String() = Nothing
+                Dim foundFiles As String() = Nothing
                 ' The model name is appended directly to ModselLG, with only a trailing separator
                 ' added. A failure here shows the "Check Model" message.
                 Dim CurrentPath = ModselLG + Me.CBSelModLG.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
-                FI2 = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
-                If FI2 IsNot Nothing And TBKeywordLG.Text <> String.Empty Then
+                foundFiles = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
+                If foundFiles IsNot Nothing And TBKeywordLG.Text <> String.Empty Then
                     Me.lstbLG.Items.Clear()
-                    For i = 0 To FI2.GetUpperBound(0)
-                        filePathAndFilename = FI2(i).ToLower
+                    For i = 0 To foundFiles.GetUpperBound(0)
+                        filePathAndFilename = foundFiles(i).ToLower
                         filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
                         If filePathAndFilename.Contains(TBKeywordLG.Text.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(TBKeywordLG.Text.ToLower) Then
-                            lstbLG.Items.Add(FI2(i).Replace(CurrentPath, ""))
+                            lstbLG.Items.Add(foundFiles(i).Replace(CurrentPath, ""))
                         End If
                     Next i
                 End If
@@ -364,15 +364,15 @@ Partial Public Class MainForm
             If CBSelModMot.SelectedItem.ToString = "Select All" Then
                 Try
                     Dim CurrentPath = ModselMOT
-                    Dim FI2 As String() = Nothing
-                    FI2 = Directory.GetFiles(ModselMOT, "*.*", SearchOption.AllDirectories)
-                    If FI2 IsNot Nothing And TBKeywordMot.Text <> String.Empty Then
+                    Dim foundFiles As String() = Nothing
+                    foundFiles = Directory.GetFiles(ModselMOT, "*.*", SearchOption.AllDirectories)
+                    If foundFiles IsNot Nothing And TBKeywordMot.Text <> String.Empty Then
                         Me.lstbMot.Items.Clear()
-                        For i = 0 To FI2.GetUpperBound(0)
-                            filePathAndFilename = FI2(i).ToLower
+                        For i = 0 To foundFiles.GetUpperBound(0)
+                            filePathAndFilename = foundFiles(i).ToLower
                             filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
                             If filePathAndFilename.Contains(TBKeywordMot.Text.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(TBKeywordMot.Text.ToLower) Then
-                                lstbMot.Items.Add(FI2(i).Replace(ModselMOT, ""))
+                                lstbMot.Items.Add(foundFiles(i).Replace(ModselMOT, ""))
                             End If
                         Next i
                     End If
@@ -380,18 +380,18 @@ Partial Public Class MainForm
 
                 End Try
             Else
-                Dim FI2 As String() = Nothing
+                Dim foundFiles As String() = Nothing
                 ' The model name is appended directly to ModselMOT, with only a trailing separator
                 ' added. A failure here shows the "Check Model" message.
                 Dim CurrentPath = ModselMOT + Me.CBSelModMot.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
-                FI2 = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
-                If FI2 IsNot Nothing And TBKeywordMot.Text <> String.Empty Then
+                foundFiles = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
+                If foundFiles IsNot Nothing And TBKeywordMot.Text <> String.Empty Then
                     Me.lstbMot.Items.Clear()
-                    For i = 0 To FI2.GetUpperBound(0)
-                        filePathAndFilename = FI2(i).ToLower
+                    For i = 0 To foundFiles.GetUpperBound(0)
+                        filePathAndFilename = foundFiles(i).ToLower
                         filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
                         If filePathAndFilename.Contains(TBKeywordMot.Text.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(TBKeywordMot.Text.ToLower) Then
-                            lstbMot.Items.Add(FI2(i).Replace(CurrentPath, ""))
+                            lstbMot.Items.Add(foundFiles(i).Replace(CurrentPath, ""))
                         End If
                     Next i
                 End If

@@ -10,7 +10,7 @@ Partial Public Class MainForm
             ' ModselSony itself; otherwise it sits in the model's subfolder. With a root of
             ' "D:\Guide\", model "Model1" and item "board.jpg" this gives
             ' "D:\Guide\Model1\board.jpg".
-            OnlyfileRun2 = ModselSony + CBSelModSony.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
+            onlyfilerunSony = ModselSony + CBSelModSony.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModSony.SelectedItem.ToString = "Select All" Then
                 ' Opens the file with whatever program Windows associates with its extension.
                 Process.Start(ModselSony + lstbSony.SelectedItem.ToString)
@@ -18,8 +18,8 @@ Partial Public Class MainForm
                 ' any of them.
                 lblFS.Text = ModselSony + lstbSony.SelectedItem.ToString
             Else
-                Process.Start(OnlyfileRun2 + lstbSony.SelectedItem.ToString)
-                lblFS.Text = OnlyfileRun2 + lstbSony.SelectedItem.ToString
+                Process.Start(onlyfilerunSony + lstbSony.SelectedItem.ToString)
+                lblFS.Text = onlyfilerunSony + lstbSony.SelectedItem.ToString
             End If
         Catch ex As System.ComponentModel.Win32Exception
             MsgBox(ex.Message)
@@ -34,13 +34,13 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub lstbSony_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstbSony.MouseDown
         Try
-            OnlyfileRun2 = ModselSony + CBSelModSony.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
+            onlyfilerunSony = ModselSony + CBSelModSony.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModSony.SelectedItem.ToString = "Select All" Then
                 PBSony.ImageLocation = ModselSony + lstbSony.SelectedItem.ToString
                 lblFS.Text = ModselSony + lstbSony.SelectedItem.ToString
             Else
-                PBSony.ImageLocation = OnlyfileRun2 + lstbSony.SelectedItem.ToString
-                lblFS.Text = OnlyfileRun2 + lstbSony.SelectedItem.ToString
+                PBSony.ImageLocation = onlyfilerunSony + lstbSony.SelectedItem.ToString
+                lblFS.Text = onlyfilerunSony + lstbSony.SelectedItem.ToString
             End If
         Catch ex As Exception
 
@@ -52,13 +52,13 @@ Partial Public Class MainForm
         ' Plays before the Try, so the click sound is heard even when no path can be built.
         startplay.Play()
         Try
-            OnlyfileRun2 = ModselSony + CBSelModSony.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
+            onlyfilerunSony = ModselSony + CBSelModSony.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModSony.SelectedItem.ToString = "Select All" Then
                 PBSony.ImageLocation = ModselSony + lstbSony.SelectedItem.ToString
                 lblFS.Text = ModselSony + lstbSony.SelectedItem.ToString
             Else
-                PBSony.ImageLocation = OnlyfileRun2 + lstbSony.SelectedItem.ToString
-                lblFS.Text = OnlyfileRun2 + lstbSony.SelectedItem.ToString
+                PBSony.ImageLocation = onlyfilerunSony + lstbSony.SelectedItem.ToString
+                lblFS.Text = onlyfilerunSony + lstbSony.SelectedItem.ToString
             End If
         Catch ex As Exception
         End Try
@@ -69,11 +69,11 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub btnOISony_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOISony.Click
         Try
-            OnlyfileRun2 = ModselSony + CBSelModSony.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
+            onlyfilerunSony = ModselSony + CBSelModSony.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModSony.SelectedItem.ToString = "Select All" Then
                 Process.Start(ModselSony + lstbSony.SelectedItem.ToString)
             Else
-                Process.Start(OnlyfileRun2 + lstbSony.SelectedItem.ToString)
+                Process.Start(onlyfilerunSony + lstbSony.SelectedItem.ToString)
             End If
         Catch ex As System.ComponentModel.Win32Exception
             MsgBox(ex.Message)
@@ -99,13 +99,13 @@ Partial Public Class MainForm
 #Region "Samsung"
     Private Sub lstbSamsung_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstbSamsung.MouseDoubleClick
         Try
-            Onlyfilerun3 = ModselSam + CBSelModSam.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
+            onlyfilerunSam = ModselSam + CBSelModSam.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModSam.SelectedItem.ToString = "Select All" Then
                 Process.Start(ModselSam + lstbSamsung.SelectedItem.ToString)
                 lblFS.Text = ModselSam + lstbSamsung.SelectedItem.ToString
             Else
-                Process.Start(Onlyfilerun3 + lstbSamsung.SelectedItem.ToString)
-                lblFS.Text = Onlyfilerun3 + lstbSamsung.SelectedItem.ToString
+                Process.Start(onlyfilerunSam + lstbSamsung.SelectedItem.ToString)
+                lblFS.Text = onlyfilerunSam + lstbSamsung.SelectedItem.ToString
             End If
         Catch ex As System.ComponentModel.Win32Exception
             MsgBox(ex.Message)
@@ -116,13 +116,13 @@ Partial Public Class MainForm
 
     Private Sub lstbSamsung_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstbSamsung.MouseDown
         Try
-            Onlyfilerun3 = ModselSam + CBSelModSam.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
+            onlyfilerunSam = ModselSam + CBSelModSam.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModSam.SelectedItem.ToString = "Select All" Then
                 PBSam.ImageLocation = ModselSam + lstbSamsung.SelectedItem.ToString
                 lblFS.Text = ModselSam + lstbSamsung.SelectedItem.ToString
             Else
-                PBSam.ImageLocation = Onlyfilerun3 + lstbSamsung.SelectedItem.ToString
-                lblFS.Text = Onlyfilerun3 + lstbSamsung.SelectedItem.ToString
+                PBSam.ImageLocation = onlyfilerunSam + lstbSamsung.SelectedItem.ToString
+                lblFS.Text = onlyfilerunSam + lstbSamsung.SelectedItem.ToString
             End If
         Catch ex As Exception
 
@@ -133,13 +133,13 @@ Partial Public Class MainForm
     Private Sub lstbSamsung_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstbSamsung.SelectedIndexChanged
         startplay.Play()
         Try
-            Onlyfilerun3 = ModselSam + CBSelModSam.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
+            onlyfilerunSam = ModselSam + CBSelModSam.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModSam.SelectedItem.ToString = "Select All" Then
                 PBSam.ImageLocation = ModselSam + lstbSamsung.SelectedItem.ToString
                 lblFS.Text = ModselSam + lstbSamsung.SelectedItem.ToString
             Else
-                PBSam.ImageLocation = Onlyfilerun3 + lstbSamsung.SelectedItem.ToString
-                lblFS.Text = Onlyfilerun3 + lstbSamsung.SelectedItem.ToString
+                PBSam.ImageLocation = onlyfilerunSam + lstbSamsung.SelectedItem.ToString
+                lblFS.Text = onlyfilerunSam + lstbSamsung.SelectedItem.ToString
             End If
         Catch ex As Exception
         End Try
@@ -149,11 +149,11 @@ Partial Public Class MainForm
     Private Sub btnOISam_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOISam.Click
         startplay.Play()
         Try
-            Onlyfilerun3 = ModselSam + CBSelModSam.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
+            onlyfilerunSam = ModselSam + CBSelModSam.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModSam.SelectedItem.ToString = "Select All" Then
                 Process.Start(ModselSam + lstbSamsung.SelectedItem.ToString)
             Else
-                Process.Start(Onlyfilerun3 + lstbSamsung.SelectedItem.ToString)
+                Process.Start(onlyfilerunSam + lstbSamsung.SelectedItem.ToString)
             End If
         Catch ex As System.ComponentModel.Win32Exception
             MsgBox(ex.Message)
@@ -177,13 +177,13 @@ Partial Public Class MainForm
 #Region "LG"
     Private Sub lstbLG_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstbLG.MouseDoubleClick
         Try
-            Onlyfilerun4 = ModselLG + CBSelModLG.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
+            onlyfilerunLG = ModselLG + CBSelModLG.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModLG.SelectedItem.ToString = "Select All" Then
                 Process.Start(ModselLG + lstbLG.SelectedItem.ToString)
                 lblFS.Text = ModselLG + lstbLG.SelectedItem.ToString
             Else
-                Process.Start(Onlyfilerun4 + lstbLG.SelectedItem.ToString)
-                lblFS.Text = Onlyfilerun4 + lstbLG.SelectedItem.ToString
+                Process.Start(onlyfilerunLG + lstbLG.SelectedItem.ToString)
+                lblFS.Text = onlyfilerunLG + lstbLG.SelectedItem.ToString
             End If
         Catch ex As System.ComponentModel.Win32Exception
             MsgBox(ex.Message)
@@ -194,13 +194,13 @@ Partial Public Class MainForm
 
     Private Sub lstbLG_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstbLG.MouseDown
         Try
-            Onlyfilerun4 = ModselLG + CBSelModLG.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
+            onlyfilerunLG = ModselLG + CBSelModLG.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModLG.SelectedItem.ToString = "Select All" Then
                 PBLG.ImageLocation = ModselLG + lstbLG.SelectedItem.ToString
                 lblFS.Text = ModselLG + lstbLG.SelectedItem.ToString
             Else
-                PBLG.ImageLocation = Onlyfilerun4 + lstbLG.SelectedItem.ToString
-                lblFS.Text = Onlyfilerun4 + lstbLG.SelectedItem.ToString
+                PBLG.ImageLocation = onlyfilerunLG + lstbLG.SelectedItem.ToString
+                lblFS.Text = onlyfilerunLG + lstbLG.SelectedItem.ToString
             End If
         Catch ex As Exception
 
@@ -211,13 +211,13 @@ Partial Public Class MainForm
     Private Sub lstbLG_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstbLG.SelectedIndexChanged
         startplay.Play()
         Try
-            Onlyfilerun4 = ModselLG + CBSelModLG.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
+            onlyfilerunLG = ModselLG + CBSelModLG.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModLG.SelectedItem.ToString = "Select All" Then
                 PBLG.ImageLocation = ModselLG + lstbLG.SelectedItem.ToString
                 lblFS.Text = ModselLG + lstbLG.SelectedItem.ToString
             Else
-                PBLG.ImageLocation = Onlyfilerun4 + lstbLG.SelectedItem.ToString
-                lblFS.Text = Onlyfilerun4 + lstbLG.SelectedItem.ToString
+                PBLG.ImageLocation = onlyfilerunLG + lstbLG.SelectedItem.ToString
+                lblFS.Text = onlyfilerunLG + lstbLG.SelectedItem.ToString
             End If
         Catch ex As Exception
         End Try
@@ -227,11 +227,11 @@ Partial Public Class MainForm
     Private Sub BtnIOLG_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnIOLG.Click
         startplay.Play()
         Try
-            Onlyfilerun4 = ModselLG + CBSelModLG.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
+            onlyfilerunLG = ModselLG + CBSelModLG.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModLG.SelectedItem.ToString = "Select All" Then
                 Process.Start(ModselLG + lstbLG.SelectedItem.ToString)
             Else
-                Process.Start(Onlyfilerun4 + lstbLG.SelectedItem.ToString)
+                Process.Start(onlyfilerunLG + lstbLG.SelectedItem.ToString)
             End If
         Catch ex As System.ComponentModel.Win32Exception
             MsgBox(ex.Message)
@@ -255,13 +255,13 @@ Partial Public Class MainForm
 #Region "Motorola"
     Private Sub lstbMot_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstbMot.MouseDoubleClick
         Try
-            OnlyFileRun5 = ModselMOT + CBSelModMot.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
+            onlyfilerunMot = ModselMOT + CBSelModMot.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModMot.SelectedItem.ToString = "Select All" Then
                 Process.Start(ModselMOT + lstbMot.SelectedItem.ToString)
                 lblFS.Text = ModselMOT + lstbMot.SelectedItem.ToString
             Else
-                Process.Start(OnlyFileRun5 + lstbMot.SelectedItem.ToString)
-                lblFS.Text = OnlyFileRun5 + lstbMot.SelectedItem.ToString
+                Process.Start(onlyfilerunMot + lstbMot.SelectedItem.ToString)
+                lblFS.Text = onlyfilerunMot + lstbMot.SelectedItem.ToString
             End If
         Catch ex As System.ComponentModel.Win32Exception
             MsgBox(ex.Message)
@@ -273,13 +273,13 @@ Partial Public Class MainForm
 
     Private Sub lstbMot_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstbMot.MouseDown
         Try
-            OnlyFileRun5 = ModselMOT + CBSelModMot.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
+            onlyfilerunMot = ModselMOT + CBSelModMot.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModMot.SelectedItem.ToString = "Select All" Then
                 PBMot.ImageLocation = ModselMOT + lstbMot.SelectedItem.ToString
                 lblFS.Text = ModselMOT + lstbMot.SelectedItem.ToString
             Else
-                PBMot.ImageLocation = OnlyFileRun5 + lstbMot.SelectedItem.ToString
-                lblFS.Text = OnlyFileRun5 + lstbMot.SelectedItem.ToString
+                PBMot.ImageLocation = onlyfilerunMot + lstbMot.SelectedItem.ToString
+                lblFS.Text = onlyfilerunMot + lstbMot.SelectedItem.ToString
             End If
         Catch ex As Exception
 
@@ -291,13 +291,13 @@ Partial Public Class MainForm
         startplay.Play()
 
         Try
-            OnlyFileRun5 = ModselMOT + CBSelModMot.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
+            onlyfilerunMot = ModselMOT + CBSelModMot.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModMot.SelectedItem.ToString = "Select All" Then
                 PBMot.ImageLocation = ModselMOT + lstbMot.SelectedItem.ToString
                 lblFS.Text = ModselMOT + lstbMot.SelectedItem.ToString
             Else
-                PBMot.ImageLocation = OnlyFileRun5 + lstbMot.SelectedItem.ToString
-                lblFS.Text = OnlyFileRun5 + lstbMot.SelectedItem.ToString
+                PBMot.ImageLocation = onlyfilerunMot + lstbMot.SelectedItem.ToString
+                lblFS.Text = onlyfilerunMot + lstbMot.SelectedItem.ToString
             End If
         Catch ex As Exception
         End Try
@@ -307,11 +307,11 @@ Partial Public Class MainForm
     Private Sub btnOIMOT_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOIMOT.Click
         startplay.Play()
         Try
-            OnlyFileRun5 = ModselMOT + CBSelModMot.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
+            onlyfilerunMot = ModselMOT + CBSelModMot.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             If CBSelModMot.SelectedItem.ToString = "Select All" Then
                 Process.Start(ModselMOT + lstbMot.SelectedItem.ToString)
             Else
-                Process.Start(OnlyFileRun5 + lstbMot.SelectedItem.ToString)
+                Process.Start(onlyfilerunMot + lstbMot.SelectedItem.ToString)
             End If
         Catch ex As System.ComponentModel.Win32Exception
             MsgBox(ex.Message)
@@ -484,12 +484,12 @@ Partial Public Class MainForm
 
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim a As New OpenFileDialog
-        a.Multiselect = False
+        Dim openDialog As New OpenFileDialog
+        openDialog.Multiselect = False
         ' A single file with one of these extensions. Its path goes straight to the player's URL.
-        a.Filter = "Audio Or Video|*.mp3;*.wma;*.mpg;*.wmv;*.avi;*.asf;"
-        If a.ShowDialog = Windows.Forms.DialogResult.OK Then
-            MPlayer.URL = a.FileName
+        openDialog.Filter = "Audio Or Video|*.mp3;*.wma;*.mpg;*.wmv;*.avi;*.asf;"
+        If openDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+            MPlayer.URL = openDialog.FileName
         End If
 
     End Sub

@@ -50,38 +50,38 @@ Partial Public Class MainForm
     Private Sub getdirectoryinfo()
         Try
             Dim filesN As String()
-            Dim l16 As String
+            Dim nokiaFolder As String
             filesN = IO.Directory.GetDirectories(ModselN)
-            For Each l16 In filesN
+            For Each nokiaFolder In filesN
                 ' Replace strips the base path to leave the folder name, e.g. base
                 ' "C:\Guides\Nokia\" turns "C:\Guides\Nokia\N95" into "N95". Without a trailing
                 ' separator on the base, each name keeps a leading separator. Replace removes
                 ' every match, not just the leading one.
-                CBSelModNokia.Items.Add(l16.Replace(ModselN, ""))
+                CBSelModNokia.Items.Add(nokiaFolder.Replace(ModselN, ""))
             Next
             Dim filesS As String()
-            Dim l22 As String
+            Dim sonyFolder As String
             filesS = IO.Directory.GetDirectories(ModselSony)
-            For Each l22 In filesS
-                CBSelModSony.Items.Add(l22.Replace(ModselSony, ""))
+            For Each sonyFolder In filesS
+                CBSelModSony.Items.Add(sonyFolder.Replace(ModselSony, ""))
             Next
             Dim filesSa As String()
-            Dim l1 As String
+            Dim samFolder As String
             filesSa = IO.Directory.GetDirectories(ModselSam)
-            For Each l1 In filesSa
-                CBSelModSam.Items.Add(l1.Replace(ModselSam, ""))
+            For Each samFolder In filesSa
+                CBSelModSam.Items.Add(samFolder.Replace(ModselSam, ""))
             Next
             Dim filesLG As String()
-            Dim l2 As String
+            Dim lgFolder As String
             filesLG = IO.Directory.GetDirectories(ModselLG)
-            For Each l2 In filesLG
-                CBSelModLG.Items.Add(l2.Replace(ModselLG, ""))
+            For Each lgFolder In filesLG
+                CBSelModLG.Items.Add(lgFolder.Replace(ModselLG, ""))
             Next
             Dim filesMOT As String()
-            Dim l3 As String
+            Dim motFolder As String
             filesMOT = IO.Directory.GetDirectories(ModselMOT)
-            For Each l3 In filesMOT
-                CBSelModMot.Items.Add(l3.Replace(ModselMOT, ""))
+            For Each motFolder In filesMOT
+                CBSelModMot.Items.Add(motFolder.Replace(ModselMOT, ""))
             Next
         Catch ex As Exception
             MsgBox("Please Check All Catagory Folders OR Send Error Report to Me... support@mail.example")
@@ -95,31 +95,31 @@ Partial Public Class MainForm
     ''' labels put in first, so it must run after getdirectoryinfo. It appends, so a second call
     ''' duplicates every entry.
     ''' </summary>
-    Private Sub listofstring()
+    Private Sub listofstringNokia()
         Dim List As String
         For Each List In CBSelModNokia.Items
             If List <> "Select All" Then lstFilesNokia.Add(List)
         Next
     End Sub 'List
-    Private Sub listofstring1()
+    Private Sub listofstringSony()
         Dim List As String
         For Each List In CBSelModSony.Items
             If List <> "Select All" Then lstFilesSony.Add(List)
         Next
     End Sub 'List
-    Private Sub listofstring2()
+    Private Sub listofstringSam()
         Dim List As String
         For Each List In CBSelModSam.Items
             If List <> "Select All" Then lstFilesSam.Add(List)
         Next
     End Sub 'List
-    Private Sub listofstring3()
+    Private Sub listofstringLG()
         Dim List As String
         For Each List In CBSelModLG.Items
             If List <> "Select All" Then lstFilesLG.Add(List)
         Next
     End Sub 'List
-    Private Sub listofstring4()
+    Private Sub listofstringMot()
         Dim List As String
         For Each List In CBSelModMot.Items
             If List <> "Select All" Then LstFilesMot.Add(List)
@@ -155,18 +155,18 @@ Partial Public Class MainForm
     ''' Order matters: the welcome screen is shown and painted before the folder scan, the scan
     ''' fills the combo boxes, the lists copy from them, and only then are selections set.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         tadaPlay.Load()
         tadaPlay.Play()
         animatedCur()
         Greating.Show()
         Me.Refresh()
         Call getdirectoryinfo()
-        Call listofstring()
-        Call listofstring1()
-        Call listofstring2()
-        Call listofstring3()
-        Call listofstring4()
+        Call listofstringNokia()
+        Call listofstringSony()
+        Call listofstringSam()
+        Call listofstringLG()
+        Call listofstringMot()
         Call getlastitems()
     End Sub
 

@@ -175,24 +175,24 @@ Partial Public Class MainForm
         ' to search and as the prefix cut from each result. Unlike onlyfilerun, it puts a separator
         ' between ModselN and the model name.
         Dim sourceDirectory As String = ModselN + IO.Path.DirectorySeparatorChar + CBSelModNokia.SelectedItem.ToString() + IO.Path.DirectorySeparatorChar
-        Dim txtFiles() As String
+        Dim allFiles() As String
         If CBSelModNokia.SelectedItem.ToString = "Select All" Then
             ' Any exception in this branch, such as a missing or unreadable root folder, empties
             ' the list and shows its reason.
             Try
-                txtFiles = Nothing
+                allFiles = Nothing
                 ' AllDirectories returns full paths from every subfolder, which is why the root is
                 ' stripped before display.
-                txtFiles = Directory.GetFiles(ModselN, "*.*", SearchOption.AllDirectories)
+                allFiles = Directory.GetFiles(ModselN, "*.*", SearchOption.AllDirectories)
                 ' The list is cleared only when the selected fault has non-empty text; otherwise
                 ' the earlier results stay. And evaluates both sides, so the fault box's
                 ' SelectedItem must not be Nothing here.
-                If txtFiles IsNot Nothing And CBProblemNokia.SelectedItem.ToString <> String.Empty Then
+                If allFiles IsNot Nothing And CBProblemNokia.SelectedItem.ToString <> String.Empty Then
                     lstbNokia.Items.Clear()
                     ' GetUpperBound(0) is Length - 1. For a folder with no files it is -1, the
                     ' loop does not run, and the list stays empty after the Clear.
-                    For i As Integer = 0 To txtFiles.GetUpperBound(0)
-                        filePathAndFilename = txtFiles(i).ToLower
+                    For i As Integer = 0 To allFiles.GetUpperBound(0)
+                        filePathAndFilename = allFiles(i).ToLower
                         filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
                         ' A file matches when the lowercased fault text appears in its lowercased
                         ' full path, or in that path with its spaces removed. Spaces are dropped
@@ -201,7 +201,7 @@ Partial Public Class MainForm
                         ' Folder names count too, so every file under a folder named after the
                         ' fault is listed.
                         If filePathAndFilename.Contains(CBProblemNokia.SelectedItem.ToString.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(CBProblemNokia.SelectedItem.ToString.ToLower) Then
-                            lstbNokia.Items.Add(txtFiles(i).Replace(ModselN, ""))
+                            lstbNokia.Items.Add(allFiles(i).Replace(ModselN, ""))
                         End If
                     Next
                 End If
@@ -351,22 +351,22 @@ Partial Public Class MainForm
     End Sub
     Private Sub CBProblemSony_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBProblemSony.SelectedIndexChanged
         Dim sourceDirectory As String = ModselSony + IO.Path.DirectorySeparatorChar + CBSelModSony.SelectedItem.ToString() + IO.Path.DirectorySeparatorChar
-        Dim txtFiles() As String
+        Dim allFiles() As String
 
         Dim fileNames() As String
 
         If CBSelModSony.SelectedItem.ToString = "Select All" Then
             Try
-                txtFiles = Nothing
-                txtFiles = Directory.GetFiles(ModselSony, "*.*", SearchOption.AllDirectories)
-                If txtFiles IsNot Nothing And CBProblemSony.SelectedItem.ToString <> String.Empty Then
+                allFiles = Nothing
+                allFiles = Directory.GetFiles(ModselSony, "*.*", SearchOption.AllDirectories)
+                If allFiles IsNot Nothing And CBProblemSony.SelectedItem.ToString <> String.Empty Then
                     lstbSony.Items.Clear()
-                    For i As Integer = 0 To txtFiles.GetUpperBound(0)
-                        filePathAndFilename = txtFiles(i).ToLower
+                    For i As Integer = 0 To allFiles.GetUpperBound(0)
+                        filePathAndFilename = allFiles(i).ToLower
 
                         filePathAndFilenameWithoutSpaces = filePathAndFilename.Replace(" ", "")
                         If filePathAndFilename.Contains(CBProblemSony.SelectedItem.ToString.ToLower) Or filePathAndFilenameWithoutSpaces.Contains(CBProblemSony.SelectedItem.ToString.ToLower) Then
-                            lstbSony.Items.Add(txtFiles(i).Replace(ModselSony, ""))
+                            lstbSony.Items.Add(allFiles(i).Replace(ModselSony, ""))
                         End If
                     Next
                 End If
@@ -697,7 +697,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub lblmot_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblmotFilter.TextChanged
+    Private Sub lblmotFilter_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblmotFilter.TextChanged
         CBSelModMot.Items.Clear()
         If lblmotFilter.Text <> "" Then
             CBSelModMot.Items.Clear()

@@ -51,7 +51,7 @@ Partial Public Class MainForm
     ''' Application folder as reported by the runtime, normally without a trailing separator, which
     ''' is why each brand folder name below begins with one.
     ''' </summary>
-    Dim FinalHIT As String = My.Application.Info.DirectoryPath
+    Dim AppDirectory As String = My.Application.Info.DirectoryPath
     Private lstFilesNokia As New Generic.List(Of String)
     Private lstFilesSony As New Generic.List(Of String)
     Private lstFilesSam As New Generic.List(Of String)
@@ -59,7 +59,7 @@ Partial Public Class MainForm
     Private LstFilesMot As New Generic.List(Of String)
 
     ''' <summary>
-    ''' The leading separator joins onto FinalHIT and the trailing one leaves the combined path
+    ''' The leading separator joins onto AppDirectory and the trailing one leaves the combined path
     ''' ending in a separator.
     ''' </summary>
     Dim nokiadirectory As String = IO.Path.DirectorySeparatorChar & "Nokia" & IO.Path.DirectorySeparatorChar
@@ -69,21 +69,21 @@ Partial Public Class MainForm
     Dim MotorolaDirectory As String = IO.Path.DirectorySeparatorChar & "Motorola" & IO.Path.DirectorySeparatorChar
 
     ''' <summary>
-    ''' Field initializers run in the order written, so FinalHIT and the brand folder strings must
-    ''' stay declared above these lines. Otherwise FinalHIT is still Nothing here and the result is
+    ''' Field initializers run in the order written, so AppDirectory and the brand folder strings must
+    ''' stay declared above these lines. Otherwise AppDirectory is still Nothing here and the result is
     ''' only "\Nokia\". For example, with the program in C:\Guide, ModselN is "C:\Guide\Nokia\".
     ''' </summary>
-    Dim ModselN As String = (FinalHIT & nokiadirectory)
-    Dim ModselSony As String = (FinalHIT & sonydirectory)
-    Dim ModselSam As String = (FinalHIT & SamDirectory)
-    Dim ModselLG As String = (FinalHIT & LGDirectory)
-    Dim ModselMOT As String = (FinalHIT & MotorolaDirectory)
+    Dim ModselN As String = (AppDirectory & nokiadirectory)
+    Dim ModselSony As String = (AppDirectory & sonydirectory)
+    Dim ModselSam As String = (AppDirectory & SamDirectory)
+    Dim ModselLG As String = (AppDirectory & LGDirectory)
+    Dim ModselMOT As String = (AppDirectory & MotorolaDirectory)
 
     Dim onlyfilerun As String
-    Dim OnlyfileRun2 As String
-    Dim Onlyfilerun3 As String
-    Dim Onlyfilerun4 As String
-    Dim OnlyFileRun5 As String
+    Dim onlyfilerunSony As String
+    Dim onlyfilerunSam As String
+    Dim onlyfilerunLG As String
+    Dim onlyfilerunMot As String
 
     Dim sb As New System.Text.StringBuilder
 
@@ -94,7 +94,7 @@ Partial Public Class MainForm
     ''' Path to an animated cursor file expected beside the executable. It is built once with the
     ''' form, so a folder change after start-up is not picked up.
     ''' </summary>
-    Dim Anifile As String = FinalHIT & "\tailcur.ani"
+    Dim Anifile As String = AppDirectory & "\tailcur.ani"
 
 
     ''' <summary>
