@@ -11,7 +11,7 @@ Partial Public Class MainForm
         Dim CurrentPath = ModselSam + IO.Path.DirectorySeparatorChar + CBSelModSam.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
         If CBSelModSam.SelectedItem.ToString = "Select All" Then
             Try
-                Dim foundFiles As String() = Nothing
+                Dim foundFiles As String()
                 ' Every file in every subfolder is searched, not only images. Any failure here,
                 ' such as a missing or unreadable folder, empties the list and shows its reason.
                 foundFiles = Directory.GetFiles(ModselSam, "*.*", SearchOption.AllDirectories)
@@ -46,8 +46,7 @@ Partial Public Class MainForm
             End Try
         Else
             Try
-                Dim foundFiles As String() = Nothing
-                foundFiles = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
+                Dim foundFiles As String() = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
                 If foundFiles IsNot Nothing And CBProblemSam.SelectedItem.ToString <> String.Empty Then
                     lstbSamsung.Items.Clear()
                     For i = 0 To foundFiles.GetUpperBound(0)
@@ -72,8 +71,7 @@ Partial Public Class MainForm
         Dim CurrentPath = ModselLG + IO.Path.DirectorySeparatorChar + CBSelModLG.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
         If CBSelModLG.SelectedItem.ToString = "Select All" Then
             Try
-                Dim foundFiles As String() = Nothing
-                foundFiles = Directory.GetFiles(ModselLG, "*.*", SearchOption.AllDirectories)
+                Dim foundFiles As String() = Directory.GetFiles(ModselLG, "*.*", SearchOption.AllDirectories)
                 If foundFiles IsNot Nothing And CBProblemLG.SelectedItem.ToString <> String.Empty Then
                     lstbLG.Items.Clear()
                     For i = 0 To foundFiles.GetUpperBound(0)
@@ -90,8 +88,7 @@ Partial Public Class MainForm
             End Try
         Else
             Try
-                Dim foundFiles As String() = Nothing
-                foundFiles = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
+                Dim foundFiles As String() = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
                 If foundFiles IsNot Nothing And CBProblemLG.SelectedItem.ToString <> String.Empty Then
                     lstbLG.Items.Clear()
                     For i = 0 To foundFiles.GetUpperBound(0)
@@ -116,8 +113,7 @@ Partial Public Class MainForm
         Dim CurrentPath = ModselMOT + IO.Path.DirectorySeparatorChar + CBSelModMot.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
         If CBSelModMot.SelectedItem.ToString = "Select All" Then
             Try
-                Dim foundFiles As String() = Nothing
-                foundFiles = Directory.GetFiles(ModselMOT, "*.*", SearchOption.AllDirectories)
+                Dim foundFiles As String() = Directory.GetFiles(ModselMOT, "*.*", SearchOption.AllDirectories)
                 If foundFiles IsNot Nothing And CBProblemMot.SelectedItem.ToString <> String.Empty Then
                     lstbMot.Items.Clear()
                     For i = 0 To foundFiles.GetUpperBound(0)
@@ -134,8 +130,7 @@ Partial Public Class MainForm
             End Try
         Else
             Try
-                Dim foundFiles As String() = Nothing
-                foundFiles = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
+                Dim foundFiles As String() = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
                 If foundFiles IsNot Nothing And CBProblemMot.SelectedItem.ToString <> String.Empty Then
                     lstbMot.Items.Clear()
                     For i = 0 To foundFiles.GetUpperBound(0)
@@ -168,7 +163,7 @@ Partial Public Class MainForm
                 ' onlyfilerun is the prefix that the open and preview handlers join with a list
                 ' entry when a specific model is selected.
                 onlyfilerun = ModselN + Me.CBSelModNokia.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
-                Dim foundFiles As String() = Nothing
+                Dim foundFiles As String()
                 Dim CurrentPath = ModselN
                 Try
                 foundFiles = Directory.GetFiles(CurrentPath, "*.*", SearchOption.AllDirectories)
@@ -186,7 +181,7 @@ Partial Public Class MainForm
                 Catch ex As Exception
                 End Try
             Else
-                Dim foundFiles As String() = Nothing
+                Dim foundFiles As String()
                 ' Entries have this whole prefix removed, so each listed name is relative to the
                 ' model folder.
                 Dim CurrentPath = ModselN + IO.Path.DirectorySeparatorChar + Me.CBSelModNokia.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
@@ -221,9 +216,7 @@ Partial Public Class MainForm
             ' previous contents.
             If CBSelModSony.SelectedItem.ToString = "Select All" Then
                 Try
-                    Dim CurrentPath = ModselSony
-                    Dim foundFiles As String() = Nothing
-                    foundFiles = Directory.GetFiles(ModselSony, "*.*", SearchOption.AllDirectories)
+                    Dim foundFiles As String() = Directory.GetFiles(ModselSony, "*.*", SearchOption.AllDirectories)
                     If foundFiles IsNot Nothing And TBKeywordSony.Text <> String.Empty Then
                         lstbSony.Items.Clear()
                         For i = 0 To foundFiles.GetUpperBound(0)
@@ -241,7 +234,7 @@ Partial Public Class MainForm
             Else
                 ' This branch has no inner Try. A missing or unreadable model folder goes to the
                 ' outer Catch and shows the "Check Model" message.
-                Dim foundFiles As String() = Nothing
+                Dim foundFiles As String()
                 ' The model name is appended directly to ModselSony, with only a trailing
                 ' separator added. Listed entries have this whole prefix removed.
                 Dim CurrentPath = ModselSony + Me.CBSelModSony.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
@@ -271,9 +264,7 @@ Partial Public Class MainForm
             ' previous contents.
             If CBSelModSam.SelectedItem.ToString = "Select All" Then
                 Try
-                    Dim CurrentPath = ModselSam
-                    Dim foundFiles As String() = Nothing
-                    foundFiles = Directory.GetFiles(ModselSam, "*.*", SearchOption.AllDirectories)
+                    Dim foundFiles As String() = Directory.GetFiles(ModselSam, "*.*", SearchOption.AllDirectories)
                     If foundFiles IsNot Nothing And TBKeywordSam.Text <> String.Empty Then
                         Me.lstbSamsung.Items.Clear()
                         For i = 0 To foundFiles.GetUpperBound(0)
@@ -288,7 +279,7 @@ Partial Public Class MainForm
 
                 End Try
             Else
-                Dim foundFiles As String() = Nothing
+                Dim foundFiles As String()
                 ' The model name is appended directly to ModselSam, with only a trailing separator
                 ' added. A failure here shows the "Check Model" message.
                 Dim CurrentPath = ModselSam + Me.CBSelModSam.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
@@ -317,9 +308,7 @@ Partial Public Class MainForm
             ' previous contents.
             If CBSelModLG.SelectedItem.ToString = "Select All" Then
                 Try
-                    Dim CurrentPath = ModselLG
-                    Dim foundFiles As String() = Nothing
-                    foundFiles = Directory.GetFiles(ModselLG, "*.*", SearchOption.AllDirectories)
+                    Dim foundFiles As String() = Directory.GetFiles(ModselLG, "*.*", SearchOption.AllDirectories)
                     If foundFiles IsNot Nothing And TBKeywordLG.Text <> String.Empty Then
                         Me.lstbLG.Items.Clear()
                         For i = 0 To foundFiles.GetUpperBound(0)
@@ -333,7 +322,7 @@ Partial Public Class MainForm
                 Catch ex As Exception
                  End Try
             Else
-                Dim foundFiles As String() = Nothing
+                Dim foundFiles As String()
                 ' The model name is appended directly to ModselLG, with only a trailing separator
                 ' added. A failure here shows the "Check Model" message.
                 Dim CurrentPath = ModselLG + Me.CBSelModLG.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
@@ -363,9 +352,7 @@ Partial Public Class MainForm
             ' previous contents.
             If CBSelModMot.SelectedItem.ToString = "Select All" Then
                 Try
-                    Dim CurrentPath = ModselMOT
-                    Dim foundFiles As String() = Nothing
-                    foundFiles = Directory.GetFiles(ModselMOT, "*.*", SearchOption.AllDirectories)
+                    Dim foundFiles As String() = Directory.GetFiles(ModselMOT, "*.*", SearchOption.AllDirectories)
                     If foundFiles IsNot Nothing And TBKeywordMot.Text <> String.Empty Then
                         Me.lstbMot.Items.Clear()
                         For i = 0 To foundFiles.GetUpperBound(0)
@@ -380,7 +367,7 @@ Partial Public Class MainForm
 
                 End Try
             Else
-                Dim foundFiles As String() = Nothing
+                Dim foundFiles As String()
                 ' The model name is appended directly to ModselMOT, with only a trailing separator
                 ' added. A failure here shows the "Check Model" message.
                 Dim CurrentPath = ModselMOT + Me.CBSelModMot.SelectedItem.ToString + IO.Path.DirectorySeparatorChar

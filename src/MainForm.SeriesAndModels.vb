@@ -139,7 +139,6 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub CBSelModNokia_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBSelModNokia.SelectedIndexChanged
-        Dim newfile As String
         ' "Select All" is matched by its text, so a model folder with exactly that name would be
         ' read as the whole brand. Both branches list files recursively and show each path with
         ' its root prefix cut off.
@@ -147,10 +146,9 @@ Partial Public Class MainForm
             lstbNokia.Items.Clear()
             For Each foundFile As String In My.Computer.FileSystem.GetFiles _
             (ModselN, FileIO.SearchOption.SearchAllSubDirectories)
-                newfile = foundFile
                 ' Replace removes every occurrence of ModselN, not only the leading one. If
                 ' ModselN is "D:\Guide\", then "D:\Guide\N95\Mic.pdf" shows as "N95\Mic.pdf".
-                lstbNokia.Items.Add(newfile.Replace(ModselN, ""))
+                lstbNokia.Items.Add(foundFile.Replace(ModselN, ""))
             Next
         Else
             ' This local hides the field of the same name, so the field is not changed in this
@@ -160,8 +158,7 @@ Partial Public Class MainForm
             lstbNokia.Items.Clear()
             For Each foundFile As String In My.Computer.FileSystem.GetFiles _
          (onlyfilerun, FileIO.SearchOption.SearchAllSubDirectories)
-                newfile = foundFile
-                lstbNokia.Items.Add(newfile.Replace(onlyfilerun, ""))
+                lstbNokia.Items.Add(foundFile.Replace(onlyfilerun, ""))
             Next
         End If
 
@@ -180,7 +177,6 @@ Partial Public Class MainForm
             ' Any exception in this branch, such as a missing or unreadable root folder, empties
             ' the list and shows its reason.
             Try
-                allFiles = Nothing
                 ' AllDirectories returns full paths from every subfolder, which is why the root is
                 ' stripped before display.
                 allFiles = Directory.GetFiles(ModselN, "*.*", SearchOption.AllDirectories)
@@ -211,7 +207,6 @@ Partial Public Class MainForm
             End Try
         Else
             Dim fileNames() As String
-            fileNames = Nothing
             ' This branch has no Try, so an exception from GetFiles leaves the handler.
             fileNames = Directory.GetFiles(sourceDirectory, "*.*", SearchOption.AllDirectories)
             If fileNames IsNot Nothing And CBProblemNokia.SelectedItem.ToString <> String.Empty Then
@@ -242,8 +237,8 @@ Partial Public Class MainForm
             For i As Integer = 0 To lstFilesNokia.Count - 1
                 ' This is a case-insensitive prefix test: "n" keeps "N95" and "n70" but not
                 ' "6300".
-                If lstFilesNokia(i).ToString.ToLower.StartsWith(lblnokiafilter.Text.ToLower) Then
-                    CBSelModNokia.Items.Add(lstFilesNokia(i).ToString)
+                If lstFilesNokia(i).ToLower.StartsWith(lblnokiafilter.Text.ToLower) Then
+                    CBSelModNokia.Items.Add(lstFilesNokia(i))
                 End If
             Next
             ' Here "Select All" is added only while a prefix is active. With an empty filter the
@@ -325,21 +320,18 @@ Partial Public Class MainForm
 
 
     Private Sub CBSelModSony_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBSelModSony.SelectedIndexChanged
-        Dim newfile As String
         If CBSelModSony.SelectedItem.ToString = "Select All" Then
             lstbSony.Items.Clear()
             For Each foundFile As String In My.Computer.FileSystem.GetFiles _
             (ModselSony, FileIO.SearchOption.SearchAllSubDirectories)
-                newfile = foundFile
-                lstbSony.Items.Add(newfile.Replace(ModselSony, ""))
+                lstbSony.Items.Add(foundFile.Replace(ModselSony, ""))
             Next
         Else
             Dim onlyfilerun As String = ModselSony & CBSelModSony.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             lstbSony.Items.Clear()
             For Each foundFile As String In My.Computer.FileSystem.GetFiles _
          (onlyfilerun, FileIO.SearchOption.SearchAllSubDirectories)
-                newfile = foundFile
-                lstbSony.Items.Add(newfile.Replace(onlyfilerun, ""))
+                lstbSony.Items.Add(foundFile.Replace(onlyfilerun, ""))
             Next
         End If
 
@@ -357,7 +349,6 @@ Partial Public Class MainForm
 
         If CBSelModSony.SelectedItem.ToString = "Select All" Then
             Try
-                allFiles = Nothing
                 allFiles = Directory.GetFiles(ModselSony, "*.*", SearchOption.AllDirectories)
                 If allFiles IsNot Nothing And CBProblemSony.SelectedItem.ToString <> String.Empty Then
                     lstbSony.Items.Clear()
@@ -378,7 +369,6 @@ Partial Public Class MainForm
             ' This branch is wrapped as well, so a failed search empties the Sony list and shows
             ' its reason.
             Try
-                fileNames = Nothing
                 fileNames = Directory.GetFiles(sourceDirectory, "*.*", SearchOption.AllDirectories)
                 If fileNames IsNot Nothing And CBProblemSony.SelectedItem.ToString <> String.Empty Then
                     lstbSony.Items.Clear()
@@ -403,8 +393,8 @@ Partial Public Class MainForm
         If lblsonyfilter.Text <> "" Then
             CBSelModSony.Items.Clear()
             For i As Integer = 0 To lstFilesSony.Count - 1
-                If lstFilesSony(i).ToString.ToLower.StartsWith(lblsonyfilter.Text.ToLower) Then
-                    CBSelModSony.Items.Add(lstFilesSony(i).ToString)
+                If lstFilesSony(i).ToLower.StartsWith(lblsonyfilter.Text.ToLower) Then
+                    CBSelModSony.Items.Add(lstFilesSony(i))
                 End If
             Next
         Else
@@ -482,21 +472,18 @@ Partial Public Class MainForm
 
 
     Private Sub CBSelModSam_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBSelModSam.SelectedIndexChanged
-        Dim newfile As String
         If CBSelModSam.SelectedItem.ToString = "Select All" Then
             lstbSamsung.Items.Clear()
             For Each foundFile As String In My.Computer.FileSystem.GetFiles _
             (ModselSam, FileIO.SearchOption.SearchAllSubDirectories)
-                newfile = foundFile
-                lstbSamsung.Items.Add(newfile.Replace(ModselSam, ""))
+                lstbSamsung.Items.Add(foundFile.Replace(ModselSam, ""))
             Next
         Else
             Dim onlyfilerun As String = ModselSam & CBSelModSam.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             lstbSamsung.Items.Clear()
             For Each foundFile As String In My.Computer.FileSystem.GetFiles _
          (onlyfilerun, FileIO.SearchOption.SearchAllSubDirectories)
-                newfile = foundFile
-                lstbSamsung.Items.Add(newfile.Replace(onlyfilerun, ""))
+                lstbSamsung.Items.Add(foundFile.Replace(onlyfilerun, ""))
             Next
         End If
 
@@ -509,8 +496,8 @@ Partial Public Class MainForm
         If lblsamfilter.Text <> "" Then
             CBSelModSam.Items.Clear()
             For i As Integer = 0 To lstFilesSam.Count - 1
-                If lstFilesSam(i).ToString.ToLower.StartsWith(lblsamfilter.Text.ToLower) Then
-                    CBSelModSam.Items.Add(lstFilesSam(i).ToString)
+                If lstFilesSam(i).ToLower.StartsWith(lblsamfilter.Text.ToLower) Then
+                    CBSelModSam.Items.Add(lstFilesSam(i))
                 End If
             Next
         Else
@@ -585,21 +572,18 @@ Partial Public Class MainForm
 
 
     Private Sub CBSelModLG_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBSelModLG.SelectedIndexChanged
-        Dim newfile As String
         If CBSelModLG.SelectedItem.ToString = "Select All" Then
             lstbLG.Items.Clear()
             For Each foundFile As String In My.Computer.FileSystem.GetFiles _
             (ModselLG, FileIO.SearchOption.SearchAllSubDirectories)
-                newfile = foundFile
-                lstbLG.Items.Add(newfile.Replace(ModselLG, ""))
+                lstbLG.Items.Add(foundFile.Replace(ModselLG, ""))
             Next
         Else
             Dim onlyfilerun As String = ModselLG & CBSelModLG.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             lstbLG.Items.Clear()
             For Each foundFile As String In My.Computer.FileSystem.GetFiles _
          (onlyfilerun, FileIO.SearchOption.SearchAllSubDirectories)
-                newfile = foundFile
-                lstbLG.Items.Add(newfile.Replace(onlyfilerun, ""))
+                lstbLG.Items.Add(foundFile.Replace(onlyfilerun, ""))
             Next
         End If
 
@@ -612,8 +596,8 @@ Partial Public Class MainForm
         If lbllgfilter.Text <> "" Then
             CBSelModLG.Items.Clear()
             For i As Integer = 0 To lstFilesLG.Count - 1
-                If lstFilesLG(i).ToString.ToLower.StartsWith(lbllgfilter.Text.ToLower) Then
-                    CBSelModLG.Items.Add(lstFilesLG(i).ToString)
+                If lstFilesLG(i).ToLower.StartsWith(lbllgfilter.Text.ToLower) Then
+                    CBSelModLG.Items.Add(lstFilesLG(i))
                 End If
             Next
         Else
@@ -674,21 +658,18 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub CBSelModMot_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBSelModMot.SelectedIndexChanged
-        Dim newfile As String
         If CBSelModMot.SelectedItem.ToString = "Select All" Then
             lstbMot.Items.Clear()
             For Each foundFile As String In My.Computer.FileSystem.GetFiles _
             (ModselMOT, FileIO.SearchOption.SearchAllSubDirectories)
-                newfile = foundFile
-                lstbMot.Items.Add(newfile.Replace(ModselMOT, ""))
+                lstbMot.Items.Add(foundFile.Replace(ModselMOT, ""))
             Next
         Else
             Dim onlyfilerun As String = ModselMOT & CBSelModMot.SelectedItem.ToString + IO.Path.DirectorySeparatorChar
             lstbMot.Items.Clear()
             For Each foundFile As String In My.Computer.FileSystem.GetFiles _
          (onlyfilerun, FileIO.SearchOption.SearchAllSubDirectories)
-                newfile = foundFile
-                lstbMot.Items.Add(newfile.Replace(onlyfilerun, ""))
+                lstbMot.Items.Add(foundFile.Replace(onlyfilerun, ""))
             Next
         End If
 
@@ -702,8 +683,8 @@ Partial Public Class MainForm
         If lblmotFilter.Text <> "" Then
             CBSelModMot.Items.Clear()
             For i As Integer = 0 To LstFilesMot.Count - 1
-                If LstFilesMot(i).ToString.ToLower.StartsWith(lblmotFilter.Text.ToLower) Then
-                    CBSelModMot.Items.Add(LstFilesMot(i).ToString)
+                If LstFilesMot(i).ToLower.StartsWith(lblmotFilter.Text.ToLower) Then
+                    CBSelModMot.Items.Add(LstFilesMot(i))
                 End If
             Next
         Else
