@@ -96,33 +96,33 @@ Partial Public Class MainForm
     ''' duplicates every entry.
     ''' </summary>
     Private Sub listofstringNokia()
-        Dim List As String
-        For Each List In CBSelModNokia.Items
-            If List <> "Select All" Then lstFilesNokia.Add(List)
+        Dim model As String
+        For Each model In CBSelModNokia.Items
+            If model <> "Select All" Then lstFilesNokia.Add(model)
         Next
     End Sub 'List
     Private Sub listofstringSony()
-        Dim List As String
-        For Each List In CBSelModSony.Items
-            If List <> "Select All" Then lstFilesSony.Add(List)
+        Dim model As String
+        For Each model In CBSelModSony.Items
+            If model <> "Select All" Then lstFilesSony.Add(model)
         Next
     End Sub 'List
     Private Sub listofstringSam()
-        Dim List As String
-        For Each List In CBSelModSam.Items
-            If List <> "Select All" Then lstFilesSam.Add(List)
+        Dim model As String
+        For Each model In CBSelModSam.Items
+            If model <> "Select All" Then lstFilesSam.Add(model)
         Next
     End Sub 'List
     Private Sub listofstringLG()
-        Dim List As String
-        For Each List In CBSelModLG.Items
-            If List <> "Select All" Then lstFilesLG.Add(List)
+        Dim model As String
+        For Each model In CBSelModLG.Items
+            If model <> "Select All" Then lstFilesLG.Add(model)
         Next
     End Sub 'List
     Private Sub listofstringMot()
-        Dim List As String
-        For Each List In CBSelModMot.Items
-            If List <> "Select All" Then LstFilesMot.Add(List)
+        Dim model As String
+        For Each model In CBSelModMot.Items
+            If model <> "Select All" Then LstFilesMot.Add(model)
         Next
     End Sub 'List
     ''' <summary>
