@@ -435,13 +435,21 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
-        Process.Start("http://www.vendor.example")
+        Try
+            Process.Start("http://www.vendor.example")
+        Catch ex As System.ComponentModel.Win32Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         WindowState = FormWindowState.Minimized
     End Sub
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        Process.Start("http://www.vendor.example/updatesMRA.htm")
+        Try
+            Process.Start("http://www.vendor.example/updatesMRA.htm")
+        Catch ex As System.ComponentModel.Win32Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Greating.Show()
